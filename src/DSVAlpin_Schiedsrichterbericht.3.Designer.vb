@@ -1,0 +1,4 @@
+Partial Class DSVAlpin_Schiedsrichterbericht
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class Dralevik_ResultateMitPunkteProGeschlecht
+
+End Class
