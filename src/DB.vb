@@ -27,7 +27,7 @@ Public Class DB
         app = Type.GetTypeFromCLSID(id)
 
         ' create instance for ADOX.Catalog
-        cat = CType(Activator.CreateInstance(app), Catalog)
+        cat = New Catalog
 
         Dim aConn As OleDbConnection = New OleDbConnection
 

@@ -676,6 +676,17 @@ Public Class DSVAlpin
         End While
 
         reader.Close()
+
+        ' Weniger gültige Zeiten als AnzahlTopX: die Läufer stehen oben im Block (z.B. 15..13) und
+        ' rücken an den Blockanfang (3..1), damit die folgenden Blöcke keine belegte Position bekommen.
+        If aktStartposForTopX <= ErsteStartposImBlock - 1 + AnzahlTopX Then
+            cmd1 = New OleDb.OleDbCommand("UPDATE tblTeilnehmer SET startpos2dg = startpos2dg - ? WHERE sex = ? AND startpos2dg IS NOT NULL", conOfClass)
+            cmd1.Parameters.AddWithValue("@Verschiebung", aktStartposForTopX - ErsteStartposImBlock + 1)
+            cmd1.Parameters.AddWithValue("@sex", Geschlecht)
+            cmd1.ExecuteNonQuery()
+            aktStartposForTopX = ErsteStartposImBlock - 1 + AnzahlTopX - aktStartposForTopX + ErsteStartposImBlock
+        End If
+
         conOfClass.Close()
 
         Return aktStartposForTopX
@@ -1010,6 +1021,55 @@ Public Class DSVAlpin
         connect1.Close()
 
     End Sub
+
+#End Region
+
+#Region "Kopien der Bewerbsdatei"
+
+    ''' <summary>
+    ''' Pfad der ältesten Kopie der Bewerbsdatei, die "Penaltyzeiten in DSVAlpin eintragen" neben
+    ''' der Bewerbsdatei angelegt hat (Name_yyyyMMdd_HHmmss.Erweiterung); leer, wenn es keine gibt.
+    ''' </summary>
+    Public Function PfadMDBVorUpdate1(ByVal Bewerbsnummer As String) As String
+        Return PfadMDBVorUpdate(0)
+    End Function
+
+    ''' <summary>
+    ''' Pfad der zweitältesten Kopie der Bewerbsdatei; leer, wenn es keine gibt.
+    ''' </summary>
+    Public Function PfadMDBVorUpdate2(ByVal Bewerbsnummer As String) As String
+        Return PfadMDBVorUpdate(1)
+    End Function
+
+    ''' <summary>
+    ''' Sucht die Kopien der geöffneten Bewerbsdatei und liefert die Kopie an der Stelle Index
+    ''' (älteste zuerst, der Zeitstempel im Namen sortiert sie).
+    ''' </summary>
+    Private Function PfadMDBVorUpdate(ByVal Index As Integer) As String
+        Dim sPfad As String = Hauptmenue.BewerbsdateiPfad
+        Dim sKopf As String
+        Dim sErweiterung As String
+        Dim Kopien As New List(Of String)
+
+        If String.IsNullOrEmpty(sPfad) OrElse Not IO.File.Exists(sPfad) Then
+            Return String.Empty
+        End If
+
+        sErweiterung = IO.Path.GetExtension(sPfad)
+        sKopf = IO.Path.GetFileNameWithoutExtension(sPfad)
+
+        For Each sDatei As String In IO.Directory.GetFiles(IO.Path.GetDirectoryName(IO.Path.GetFullPath(sPfad)), sKopf & "_*" & sErweiterung)
+            If Text.RegularExpressions.Regex.IsMatch(IO.Path.GetFileNameWithoutExtension(sDatei), "^" & Text.RegularExpressions.Regex.Escape(sKopf) & "_\d{8}_\d{6}$") Then
+                Kopien.Add(sDatei)
+            End If
+        Next
+        Kopien.Sort(StringComparer.Ordinal)
+
+        If Index < Kopien.Count Then
+            Return Kopien(Index)
+        End If
+        Return String.Empty
+    End Function
 
 #End Region
 

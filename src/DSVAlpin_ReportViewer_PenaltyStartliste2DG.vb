@@ -1,7 +1,7 @@
 Public Class DSVAlpin_ReportViewer_PenaltyStartliste2DG
 
     Private Sub DSVAlpin_ReportViewer_PenaltyStartliste2DG_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.DSVAlpinBewerbsdatenTableAdapter.Fill(Me.Dralevik_DSVAlpinBewerbsdatenForReportKopfUndFuss.DSVAlpinBewerbsdaten, Hauptmenue.DSVAlpinBewerbsname)
+        Me.DSVAlpinBewerbsdatenTableAdapter.Fill(Me.Dralevik_DSVAlpinBewerbsdatenForReportKopfUndFuss.DSVAlpinBewerbsdaten, Hauptmenue.DSVAlpinDisziplinBewerbsnummer)
 
         Me.TblTeilnehmerTableAdapter.Fill(Me.Dralevik_PenaltyStartliste2DG.tblTeilnehmer)
 

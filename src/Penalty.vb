@@ -314,9 +314,9 @@ Public Class Penalty
         myCommand.Parameters.AddWithValue("?", If(mp_Penalty_MaennlichNIZ, String.Empty))
         myCommand.Parameters.AddWithValue("?", If(mp_Penalty_MaennlichDQ, String.Empty))
         myCommand.Parameters.AddWithValue("?", If(mp_Penalty_MaennlichZeitueberschreitung, String.Empty))
-        ' The row is chosen where RennNr equals Hauptmenue.DSVAlpinBewerbsname. If no row matches,
-        ' the update changes nothing and raises no error.
-        myCommand.Parameters.AddWithValue("?", If(Hauptmenue.DSVAlpinBewerbsname, String.Empty))
+        ' The row is chosen where RennNr equals Hauptmenue.DSVAlpinDisziplinBewerbsnummer, the key
+        ' the import writes.
+        myCommand.Parameters.AddWithValue("?", If(Hauptmenue.DSVAlpinDisziplinBewerbsnummer, String.Empty))
         myCommand.ExecuteNonQuery()
 
         myConn.Close()
@@ -482,8 +482,8 @@ Public Class Penalty
     End Sub
 
     ''' <summary>
-    ''' Loads the values saved by PenaltyBerechnenUndEintragen for the race named
-    ''' Hauptmenue.DSVAlpinBewerbsname. If no row exists, or any column holds NULL, the reads below
+    ''' Loads the values saved by PenaltyBerechnenUndEintragen for the discipline
+    ''' Hauptmenue.DSVAlpinDisziplinBewerbsnummer. If no row exists, or any column holds NULL, the reads below
     ''' throw. Read's result is not checked, and CStr and CDbl do not accept DBNull.
     ''' </summary>
     Public Sub LadePenalty()
@@ -506,7 +506,7 @@ Public Class Penalty
             "Penalty_MaennlichZeitueberschreitung " & _
             "FROM DSVAlpinBewerbsdaten WHERE RennNr = ?"
         myCommand.CommandText = strSQL
-        myCommand.Parameters.AddWithValue("?", If(Hauptmenue.DSVAlpinBewerbsname, String.Empty))
+        myCommand.Parameters.AddWithValue("?", If(Hauptmenue.DSVAlpinDisziplinBewerbsnummer, String.Empty))
         myReader = myCommand.ExecuteReader()
 
         '### Daten auflisten

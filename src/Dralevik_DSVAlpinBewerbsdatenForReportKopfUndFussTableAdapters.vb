@@ -1,0 +1,54 @@
+Option Explicit On
+
+Namespace Dralevik_DSVAlpinBewerbsdatenForReportKopfUndFussTableAdapters
+
+    ''' <summary>
+    ''' Liest Kopf- und Fußdaten eines Rennens aus DSVAlpinBewerbsdaten in Dralevik.mdb
+    ''' </summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Public Class DSVAlpinBewerbsdatenTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        ''' <summary>
+        ''' Tabelle vor dem Füllen leeren
+        ''' </summary>
+        Public Property ClearBeforeFill As Boolean = True
+
+        ''' <summary>
+        ''' Füllt die Tabelle mit der Zeile des Rennens RennNr
+        ''' </summary>
+        ''' <returns>Anzahl der gelesenen Zeilen</returns>
+        Public Overridable Function Fill(ByVal dataTable As Dralevik_DSVAlpinBewerbsdatenForReportKopfUndFuss.DSVAlpinBewerbsdatenDataTable, ByVal RennNr As String) As Integer
+            Dim aConn As New OleDb.OleDbConnection
+            Dim aCmd As OleDb.OleDbCommand
+            Dim adapter As OleDb.OleDbDataAdapter
+            Dim strSQL As String
+
+            aConn.ConnectionString = CStr(My.Settings("DralevikConnectionString"))
+
+            strSQL = "SELECT RennNr, Saison, Veranstaltung, Disziplin, Datum, OrganisatorName, OrganisatorLSV, " &
+                 "Penalty_Durchgang, Penalty_BestzeitWeiblichPenalty, Penalty_BestzeitMaennlichPenalty " &
+                 "FROM DSVAlpinBewerbsdaten WHERE RennNr = ?"
+            aCmd = New OleDb.OleDbCommand(strSQL, aConn)
+            ' RennNr geht als Parameter (?) hinein.
+            aCmd.Parameters.AddWithValue("?", If(RennNr, String.Empty))
+
+            If ClearBeforeFill Then
+                dataTable.Clear()
+            End If
+
+            Try
+                aConn.Open()
+                adapter = New OleDb.OleDbDataAdapter(aCmd)
+                Fill = adapter.Fill(dataTable)
+                aConn.Close()
+            Finally
+                If aConn IsNot Nothing Then aConn.Dispose()
+            End Try
+
+        End Function
+
+    End Class
+
+End Namespace
