@@ -507,6 +507,9 @@ Namespace Global.System.Data.OleDb
                 Throw New InvalidOperationException("Die Connection-Eigenschaft wurde nicht initialisiert.")
             End If
             Connection.PruefeOffen()
+            If String.IsNullOrWhiteSpace(CommandText) Then
+                Throw New InvalidOperationException("Die CommandText-Eigenschaft wurde nicht initialisiert.")
+            End If
             betroffen = 0
 
             Try
