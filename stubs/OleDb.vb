@@ -21,7 +21,9 @@
 '   - & (Textverkettung)                 -> ||
 '   - tbl IN '<Pfad>' und [<Pfad>].tbl   -> ATTACH der Datei und alias.tbl
 '   - ? -> benannte Parameter @p0, @p1 ... (Bindung nach Position, wie bei OleDb)
-'   - Datumstext (z.B. '24.01.2024') für DATE-Spalten -> ISO-Text, den Mono.Data.Sqlite liest
+'   - Datumstext (z.B. '24.01.2024') für DATE-Spalten und #m/d/yyyy# -> ISO-Text, den
+'     Mono.Data.Sqlite als DateTime liest; Text vergleicht ohne Groß-/Kleinschreibung
+'     (COLLATE NOCASE), Ja/Nein liest jeden Wert ungleich 0 als True
 Imports System.Collections.Generic
 Imports System.Data
 Imports System.Data.Common
