@@ -1,0 +1,74 @@
+'
+' DSVAlpin > Schiedsrichterbericht : DSVAlpin_Schiedsrichterbericht und sein Bericht
+'
+Public Class SchiedsrichterberichtTests
+
+    ' Zeile des Berichts, gelesen, während der modale Bericht offen ist
+    Private mBerichtZeile As DataRow
+
+    ''' <summary>
+    ''' Schließt den modalen Bericht, sobald er offen ist, und merkt sich seine Zeile.
+    ''' </summary>
+    Private Sub BerichtSchliessen(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is Global.DRALEVIK.DSVAlpin_ReportViewer_Schiedsrichterbericht AndAlso f.Visible Then
+                Dim dt As DataTable = DirectCast(f, Global.DRALEVIK.DSVAlpin_ReportViewer_Schiedsrichterbericht).Dralevik_DSVAlpinBewerbsdaten.Tables("DSVAlpinBewerbsdaten")
+                If dt.Rows.Count > 0 Then mBerichtZeile = dt.Rows(0)
+                f.Close()
+                Exit For
+            End If
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub GespeicherteEingabenErscheinenImBerichtUndImFormular()
+        Dim sPfad As String
+
+        DralevikDbErstellen()
+        sPfad = BewerbsdateiErstellen()
+        Ausfuehren(Jet & sPfad, "INSERT INTO tblListenkopf VALUES (2, 3, 'Hans Schiri')")
+        Laeufer(sPfad, 1, "W", "Huber", "GER", "SC Oberstdorf")
+        Zeit(sPfad, 1, 2, 1, 0, 61.5)
+        Zeit(sPfad, 1, 2, 2, 0, 60.25)
+
+        AufSta(Sub()
+                   BewerbOeffnen(sPfad)
+                   Dim imp = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_ResultateImportieren
+                   imp.Show()
+                   imp.ComboBox_Disziplinname.SelectedIndex = 0
+                   imp.Button_ResultateImportieren.PerformClick()
+
+                   ' Vom Import gefüllt; Funkverbindung schreibt der Import nicht
+                   Dim f = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_Schiedsrichterbericht
+                   f.Show()
+                   Assert.Equal("Hans Schiri", f.TextBox_SchiedsrichterName.Text)
+                   Assert.Equal("1", f.TextBox_AnzahlTeilnehmer.Text)
+                   Assert.False(f.CheckBox_Funkverbindung.Checked)
+
+                   f.TextBox_SchiedsrichterName.Text = "Eva Richter"
+                   f.TextBox_AnzahlTeilnehmer.Text = "5"
+                   f.CheckBox_FISHomologiert.Checked = True
+                   Dim uhr As New Timer With {.Interval = 100}
+                   AddHandler uhr.Tick, AddressOf BerichtSchliessen
+                   uhr.Start()
+                   f.Button_SchiedsrichterberichtAnzeigen.PerformClick()
+                   uhr.Stop()
+                   f.Close()
+
+                   f = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_Schiedsrichterbericht
+                   f.Show()
+                   Assert.Equal("Eva Richter", f.TextBox_SchiedsrichterName.Text)
+                   Assert.Equal("5", f.TextBox_AnzahlTeilnehmer.Text)
+                   Assert.True(f.CheckBox_FISHomologiert.Checked)
+                   Assert.Equal(New Date(2026, 1, 17), CDate(f.TextBox_Datum.Text))
+               End Sub)
+
+        Assert.Equal("Eva Richter", mBerichtZeile("SchiedsrichterName"))
+        Assert.Equal(5, CInt(mBerichtZeile("AnzahlTeilnehmer")))
+        Assert.True(CBool(mBerichtZeile("FISHomologiert")))
+        Assert.False(CBool(mBerichtZeile("Funkverbindung")))
+        ' nur Frage und Erfolgsmeldung des Imports, kein Fehler beim Laden und Speichern
+        Assert.Equal(2, Meldungen.Count)
+    End Sub
+
+End Class
