@@ -362,11 +362,12 @@ Public Class DSVAlpin
             While reader.Read
 
                 ' A new sex restarts at place 1. Equal times share a place, and the next slower
-                ' time adds only 1, so 50.1, 50.1 and 51.0 give places 1, 1 and 2.
+                ' time adds only 1, so 50.1, 50.1 and 51.0 give places 1, 1 and 2. Times are compared
+                ' to the hundredth: a sum of two runs in fractions of a day is not exact (120.9999999).
                 If reader("sex") <> aktSex Then
                     aktSex = CStr(reader("sex"))
                     Platz = 1
-                ElseIf reader("ZeitGesamt") > aktNETTO Then
+                ElseIf Math.Round(CDbl(reader("ZeitGesamt")), 2) > Math.Round(aktNETTO, 2) Then
                     Platz += 1
                 End If
 
