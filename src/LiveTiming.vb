@@ -760,7 +760,7 @@ Public Class LiveTiming
             p_nachname = MyReader("nachname")
             p_vorname = MyReader("vorname")
             p_jahrgang = MyReader("jahrgang")
-            p_verein = MyReader("verein")
+            p_verein = IIf(IsDBNull(MyReader("verein")), String.Empty, MyReader("verein"))
             p_nation = MyReader("nation")
             p_klname = MyReader("klname")
             p_grpname = MyReader("grpname")

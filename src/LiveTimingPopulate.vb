@@ -35,7 +35,7 @@ Public Class LiveTimingPopulate
         ComboBox_Schnittstelle.DataSource = New BindingSource(dic, Nothing)
         ComboBox_Schnittstelle.DisplayMember = "Value"
         ComboBox_Schnittstelle.ValueMember = "Key"
-        ComboBox_Schnittstelle.SelectedItem = "DSVAlpin"
+        ComboBox_Schnittstelle.SelectedValue = "DSVAlpin"
     End Sub
 
     Private Sub Combobox_Durchgang_Fuellen()
@@ -45,7 +45,7 @@ Public Class LiveTimingPopulate
         ComboBox_Durchgang.DataSource = New BindingSource(dic, Nothing)
         ComboBox_Durchgang.DisplayMember = "Value"
         ComboBox_Durchgang.ValueMember = "Key"
-        ComboBox_Durchgang.SelectedItem = "1"
+        ComboBox_Durchgang.SelectedValue = "1"
     End Sub
 
     Private Sub Combobox_Disziplin_Fuellen()
