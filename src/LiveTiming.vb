@@ -198,6 +198,8 @@ Public Class LiveTiming
         MyReader = Mycmd.ExecuteReader()
 
         i = 0
+        If ListviewName = "ListView_InDerWertung" Then AnzahlInDerWertung = 0
+        If ListviewName = "ListView_NichtInDerWertung" Then AnzahlNichtInDerWertung = 0
         While MyReader.Read()
             With MyListView.Items.Add(MyReader("id"))
                 .SubItems.Add(MyReader("startnr"))
