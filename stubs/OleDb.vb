@@ -39,26 +39,6 @@ Namespace Global.System.Data.OleDb
     ''' Datentypen der OleDb-Parameter (Werte wie im echten System.Data.OleDb).
     ''' </summary>
     Public Enum OleDbType
-        Empty = 0
-        SmallInt = 2
-        [Integer] = 3
-        [Single] = 4
-        [Double] = 5
-        Currency = 6
-        [Date] = 7
-        [Boolean] = 11
-        [Decimal] = 14
-        TinyInt = 16
-        UnsignedTinyInt = 17
-        BigInt = 20
-        Numeric = 131
-        [Char] = 129
-        WChar = 130
-        DBDate = 133
-        DBTime = 134
-        DBTimeStamp = 135
-        VarChar = 200
-        LongVarChar = 201
         VarWChar = 202
         LongVarWChar = 203
     End Enum
@@ -86,25 +66,9 @@ Namespace Global.System.Data.OleDb
     ''' im SQL-Text gebunden.
     ''' </summary>
     Public Class OleDbParameter
-        Private mTyp As OleDbType = OleDbType.VarWChar
-        Private mTypGesetzt As Boolean = False
-
         Public Property ParameterName As String
         Public Property Value As Object
-        Public Property Size As Integer
-
-        Public Property OleDbType As OleDbType
-            Get
-                Return mTyp
-            End Get
-            Set(ByVal value As OleDbType)
-                mTyp = value
-                mTypGesetzt = True
-            End Set
-        End Property
-
-        Public Sub New()
-        End Sub
+        Public Property OleDbType As OleDbType = OleDbType.VarWChar
 
         Public Sub New(ByVal name As String, ByVal value As Object)
             Me.ParameterName = name
@@ -115,33 +79,6 @@ Namespace Global.System.Data.OleDb
             Me.ParameterName = name
             Me.OleDbType = dataType
         End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer)
-            Me.ParameterName = name
-            Me.OleDbType = dataType
-            Me.Size = size
-        End Sub
-
-        ''' <summary>
-        ''' Spaltenart aus dem ausdrücklich gesetzten OleDbType ("" wenn keiner gesetzt ist).
-        ''' </summary>
-        Friend ReadOnly Property Art As String
-            Get
-                If Not mTypGesetzt Then Return ""
-                Select Case mTyp
-                    Case OleDbType.Date, OleDbType.DBDate, OleDbType.DBTime, OleDbType.DBTimeStamp
-                        Return "DATE"
-                    Case OleDbType.Boolean
-                        Return "BOOL"
-                    Case OleDbType.SmallInt, OleDbType.Integer, OleDbType.TinyInt, OleDbType.UnsignedTinyInt, OleDbType.BigInt
-                        Return "INT"
-                    Case OleDbType.Single, OleDbType.Double, OleDbType.Currency, OleDbType.Decimal, OleDbType.Numeric
-                        Return "REAL"
-                    Case Else
-                        Return ""
-                End Select
-            End Get
-        End Property
     End Class
 
     ''' <summary>
@@ -150,21 +87,14 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbParameterCollection
         Private ReadOnly mListe As New List(Of OleDbParameter)
 
-        Public Function Add(ByVal value As OleDbParameter) As OleDbParameter
-            mListe.Add(value)
-            Return value
-        End Function
-
         Public Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType))
-        End Function
-
-        Public Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType, size))
+            mListe.Add(New OleDbParameter(parameterName, oleDbType))
+            Return mListe(mListe.Count - 1)
         End Function
 
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, value))
+            mListe.Add(New OleDbParameter(parameterName, value))
+            Return mListe(mListe.Count - 1)
         End Function
 
         Public Sub Clear()
@@ -180,15 +110,6 @@ Namespace Global.System.Data.OleDb
         Default Public ReadOnly Property Item(ByVal index As Integer) As OleDbParameter
             Get
                 Return mListe(index)
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal parameterName As String) As OleDbParameter
-            Get
-                For Each p As OleDbParameter In mListe
-                    If String.Equals(p.ParameterName, parameterName, StringComparison.OrdinalIgnoreCase) Then Return p
-                Next
-                Throw New IndexOutOfRangeException("Kein Parameter mit dem Namen '" & parameterName & "'.")
             End Get
         End Property
     End Class
@@ -481,8 +402,7 @@ Namespace Global.System.Data.OleDb
         ''' </summary>
         Public Function ExecuteReader() As OleDbDataReader
             Dim betroffen As Integer
-            Dim ergebnis As DataTable = Ausfuehren(betroffen)
-            Return New OleDbDataReader(ergebnis, betroffen)
+            Return New OleDbDataReader(Ausfuehren(betroffen))
         End Function
 
         Public Function ExecuteScalar() As Object
@@ -526,7 +446,6 @@ Namespace Global.System.Data.OleDb
                     For i = 0 To uebersetzung.AnzahlParameter - 1
                         art = ""
                         uebersetzung.ParameterArt.TryGetValue(i, art)
-                        If art = "" Then art = mParameter(i).Art
                         befehl.Parameters.Add(New SqliteParameter("@p" & i.ToString(CultureInfo.InvariantCulture),
                                                                   JetSql.ParameterWert(mParameter(i).Value, art)))
                     Next
@@ -556,13 +475,11 @@ Namespace Global.System.Data.OleDb
         Implements IDisposable
 
         Private ReadOnly mTabelle As DataTable
-        Private ReadOnly mBetroffen As Integer
         Private mZeile As Integer = -1
         Private mGeschlossen As Boolean = False
 
-        Friend Sub New(ByVal tabelle As DataTable, ByVal betroffen As Integer)
+        Friend Sub New(ByVal tabelle As DataTable)
             mTabelle = tabelle
-            mBetroffen = betroffen
         End Sub
 
         Public Function Read() As Boolean
@@ -579,55 +496,15 @@ Namespace Global.System.Data.OleDb
             Close()
         End Sub
 
-        Public ReadOnly Property HasRows As Boolean
-            Get
-                Return mTabelle.Rows.Count > 0
-            End Get
-        End Property
-
-        Public ReadOnly Property FieldCount As Integer
-            Get
-                Return mTabelle.Columns.Count
-            End Get
-        End Property
-
-        Public ReadOnly Property RecordsAffected As Integer
-            Get
-                Return mBetroffen
-            End Get
-        End Property
-
-        Public Function GetName(ByVal ordinal As Integer) As String
-            Return mTabelle.Columns(ordinal).ColumnName
-        End Function
-
-        Public Function GetOrdinal(ByVal name As String) As Integer
-            Dim index As Integer = mTabelle.Columns.IndexOf(name)
-            If index < 0 Then Throw New IndexOutOfRangeException(name)
-            Return index
-        End Function
-
-        Public Function GetValue(ByVal ordinal As Integer) As Object
-            If mGeschlossen Then Throw New InvalidOperationException("Der Reader ist geschlossen.")
-            If mZeile < 0 OrElse mZeile >= mTabelle.Rows.Count Then
-                Throw New InvalidOperationException("Für die Zeile/Spalte sind keine Daten vorhanden.")
-            End If
-            Return mTabelle.Rows(mZeile)(ordinal)
-        End Function
-
-        Public Function IsDBNull(ByVal ordinal As Integer) As Boolean
-            Return TypeOf GetValue(ordinal) Is DBNull
-        End Function
-
         Default Public ReadOnly Property Item(ByVal name As String) As Object
             Get
-                Return GetValue(GetOrdinal(name))
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
-            Get
-                Return GetValue(ordinal)
+                Dim index As Integer = mTabelle.Columns.IndexOf(name)
+                If mGeschlossen Then Throw New InvalidOperationException("Der Reader ist geschlossen.")
+                If index < 0 Then Throw New IndexOutOfRangeException(name)
+                If mZeile < 0 OrElse mZeile >= mTabelle.Rows.Count Then
+                    Throw New InvalidOperationException("Für die Zeile/Spalte sind keine Daten vorhanden.")
+                End If
+                Return mTabelle.Rows(mZeile)(index)
             End Get
         End Property
     End Class
@@ -636,12 +513,7 @@ Namespace Global.System.Data.OleDb
     ''' Füllt eine DataTable aus dem SelectCommand (für DB.DoesFieldExist und die TableAdapter).
     ''' </summary>
     Public Class OleDbDataAdapter
-        Implements IDisposable
-
         Public Property SelectCommand As OleDbCommand
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal selectCommand As OleDbCommand)
             Me.SelectCommand = selectCommand
@@ -700,9 +572,6 @@ Namespace Global.System.Data.OleDb
             End Try
             Return ergebnis.Rows.Count
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-        End Sub
     End Class
 
     ''' <summary>
