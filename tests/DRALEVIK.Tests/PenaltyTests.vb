@@ -49,20 +49,12 @@ Public Class PenaltyTests
     ''' Klickt den Knopf und gibt Überschriften und Zellen des geöffneten Berichts zurück ("|" dazwischen)
     ''' </summary>
     Private Function Bericht(ByVal knopf As Button) As String
-        Dim sText As String = Nothing
-        Dim uhr As New Timer With {.Interval = 100}
-        AddHandler uhr.Tick, Sub()
-                                 Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Name.StartsWith("DSVAlpin_ReportViewer"))
-                                 If f Is Nothing Then Exit Sub
-                                 uhr.Stop()
-                                 Dim inhalt As Control = f.Controls.Find("ReportViewer1", True)(0).Controls(0)
-                                 sText = String.Join("|", inhalt.Controls.OfType(Of Label)().Select(Function(l) l.Text).Concat(
-                                     inhalt.Controls.OfType(Of DataGridView)().SelectMany(Function(g) g.Rows.Cast(Of DataGridViewRow)()).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) Convert.ToString(c.Value))))
-                                 f.Close()
-                             End Sub
-        uhr.Start()
+        Dim inhalt As Control
+        Berichte.Clear()
         knopf.PerformClick()
-        Return sText
+        inhalt = Berichte.Single().Controls.Find("ReportViewer1", True)(0).Controls(0)
+        Return String.Join("|", inhalt.Controls.OfType(Of Label)().Select(Function(l) l.Text).Concat(
+            inhalt.Controls.OfType(Of DataGridView)().SelectMany(Function(g) g.Rows.Cast(Of DataGridViewRow)()).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) Convert.ToString(c.Value))))
     End Function
 
     <Fact>

@@ -3,10 +3,6 @@
 '
 Public Class PunktewertungTests
 
-    ' Name des Reportformulars, das der Knopf geöffnet hat, und die Zahl seiner Zeilen
-    Private sReport As String
-    Private iReportZeilen As Integer
-
     ''' <summary>
     ''' Läufer in der Bewerbsdatei (für die Liste der Verbände) und in tblTeilnehmer von Dralevik.mdb
     ''' (wie nach dem Import, Zeiten in Sekunden)
@@ -19,26 +15,12 @@ Public Class PunktewertungTests
 
     ''' <summary>
     ''' Öffnet DSVAlpin_Teamwertung, hakt die Nationen an und klickt den Knopf. Der Report wird mit
-    ''' ShowDialog geöffnet: ein Timer merkt sich ihn und schließt ihn.
+    ''' ShowDialog geöffnet; AufSta schließt ihn und merkt ihn in Berichte.
     ''' </summary>
     Private Sub Punktewertung(ByVal bVerband As Boolean, ByVal ParamArray nationen() As String)
-        sReport = Nothing
+        Berichte.Clear()
         AufSta(Sub()
                    Dim f = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_Teamwertung
-                   Dim uhr As New Timer With {.Interval = 50}
-                   AddHandler uhr.Tick, Sub()
-                                            For Each r As Form In Application.OpenForms
-                                                If r.Name.StartsWith("DSVAlpin_ReportViewer_") AndAlso r.Visible Then
-                                                    sReport = r.Name
-                                                    Dim ds As DataSet = If(TryCast(r, Global.DRALEVIK.DSVAlpin_ReportViewer_TeamwertungNachVerband)?.Dralevik_ResultateMitPunkteProGeschlecht,
-                                                                           TryCast(r, Global.DRALEVIK.DSVAlpin_ReportViewer_TeamwertungNachVerein)?.Dralevik_ResultateMitPunkteProGeschlecht)
-                                                    iReportZeilen = ds.Tables("tblTeilnehmer").Rows.Count
-                                                    r.Close()
-                                                    Exit For
-                                                End If
-                                            Next
-                                        End Sub
-                   uhr.Start()
                    f.Show()
                    f.Wertung_Verband.Checked = bVerband
                    f.Wertung_Verein.Checked = Not bVerband
@@ -46,7 +28,6 @@ Public Class PunktewertungTests
                        f.CheckedListBox_Verbaende.SetItemChecked(i, nationen.Contains(CStr(f.CheckedListBox_Verbaende.Items(i))))
                    Next
                    f.Button_ErstellePunktewertung.PerformClick()
-                   uhr.Stop()
                End Sub)
     End Sub
 
@@ -72,11 +53,10 @@ Public Class PunktewertungTests
         ' Ohne Auswahl nur die Meldung
         Punktewertung(True)
         Assert.Equal({"Du hast keine Verbände ausgewählt!"}, Meldungen.ToArray())
-        Assert.Null(sReport)
+        Assert.Empty(Berichte)
 
         Punktewertung(True, "AUT", "GER")
-        Assert.Equal("DSVAlpin_ReportViewer_TeamwertungNachVerband", sReport)
-        Assert.Equal(4, iReportZeilen)
+        Assert.Equal(4, DirectCast(Berichte.Single(), Global.DRALEVIK.DSVAlpin_ReportViewer_TeamwertungNachVerband).Dralevik_ResultateMitPunkteProGeschlecht.Tables("tblTeilnehmer").Rows.Count)
         Assert.Equal({"1:1/100", "2:2/80", "3:0/0", "4:1/100", "5:0/0", "6:2/80"}, PlatzUndPunkte())
     End Sub
 
@@ -91,8 +71,7 @@ Public Class PunktewertungTests
 
         Punktewertung(False, "GER")
 
-        Assert.Equal("DSVAlpin_ReportViewer_TeamwertungNachVerein", sReport)
-        Assert.Equal(3, iReportZeilen)
+        Assert.Equal(3, DirectCast(Berichte.Single(), Global.DRALEVIK.DSVAlpin_ReportViewer_TeamwertungNachVerein).Dralevik_ResultateMitPunkteProGeschlecht.Tables("tblTeilnehmer").Rows.Count)
         Assert.Equal({"1:1/100", "2:1/100", "3:2/80"}, PlatzUndPunkte())
     End Sub
 

@@ -3,26 +3,10 @@
 '
 Public Class SchiedsrichterberichtTests
 
-    ' Zeile des Berichts, gelesen, während der modale Bericht offen ist
-    Private mBerichtZeile As DataRow
-
-    ''' <summary>
-    ''' Schließt den modalen Bericht, sobald er offen ist, und merkt sich seine Zeile.
-    ''' </summary>
-    Private Sub BerichtSchliessen(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms
-            If TypeOf f Is Global.DRALEVIK.DSVAlpin_ReportViewer_Schiedsrichterbericht AndAlso f.Visible Then
-                Dim dt As DataTable = DirectCast(f, Global.DRALEVIK.DSVAlpin_ReportViewer_Schiedsrichterbericht).Dralevik_DSVAlpinBewerbsdaten.Tables("DSVAlpinBewerbsdaten")
-                If dt.Rows.Count > 0 Then mBerichtZeile = dt.Rows(0)
-                f.Close()
-                Exit For
-            End If
-        Next
-    End Sub
-
     <Fact>
     Public Sub GespeicherteEingabenErscheinenImBerichtUndImFormular()
         Dim sPfad As String
+        Dim zeile As DataRow
 
         DralevikDbErstellen()
         sPfad = BewerbsdateiErstellen()
@@ -48,11 +32,7 @@ Public Class SchiedsrichterberichtTests
                    f.TextBox_SchiedsrichterName.Text = "Eva Richter"
                    f.TextBox_AnzahlTeilnehmer.Text = "5"
                    f.CheckBox_FISHomologiert.Checked = True
-                   Dim uhr As New Timer With {.Interval = 100}
-                   AddHandler uhr.Tick, AddressOf BerichtSchliessen
-                   uhr.Start()
                    f.Button_SchiedsrichterberichtAnzeigen.PerformClick()
-                   uhr.Stop()
                    f.Close()
 
                    f = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_Schiedsrichterbericht
@@ -63,10 +43,11 @@ Public Class SchiedsrichterberichtTests
                    Assert.Equal(New Date(2026, 1, 17), CDate(f.TextBox_Datum.Text))
                End Sub)
 
-        Assert.Equal("Eva Richter", mBerichtZeile("SchiedsrichterName"))
-        Assert.Equal(5, CInt(mBerichtZeile("AnzahlTeilnehmer")))
-        Assert.True(CBool(mBerichtZeile("FISHomologiert")))
-        Assert.False(CBool(mBerichtZeile("Funkverbindung")))
+        zeile = DirectCast(Berichte.Single(), Global.DRALEVIK.DSVAlpin_ReportViewer_Schiedsrichterbericht).Dralevik_DSVAlpinBewerbsdaten.Tables("DSVAlpinBewerbsdaten").Rows(0)
+        Assert.Equal("Eva Richter", zeile("SchiedsrichterName"))
+        Assert.Equal(5, CInt(zeile("AnzahlTeilnehmer")))
+        Assert.True(CBool(zeile("FISHomologiert")))
+        Assert.False(CBool(zeile("Funkverbindung")))
         ' nur Frage und Erfolgsmeldung des Imports, kein Fehler beim Laden und Speichern
         Assert.Equal(2, Meldungen.Count)
     End Sub

@@ -11,6 +11,8 @@ Public Module TestHilfe
     Public Meldungen As New List(Of String)
     ' Antwort auf die nächste Meldung (Yes/No); ohne Eintrag OK bzw. Yes
     Public Antworten As New Queue(Of DialogResult)
+    ' Modal geöffnete Berichte (DSVAlpin_ReportViewer_*), geschlossen, ihre Daten bleiben lesbar
+    Public Berichte As New List(Of Form)
 
     ' Die OleDb-Klassen des Programms (Stand-in); System.Data.dll hat Klassen gleichen Namens
     Private Function OleDb(ByVal sKlasse As String, ByVal ParamArray args() As Object) As Object
@@ -20,7 +22,8 @@ Public Module TestHilfe
     Public Const Jet As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
 
     ''' <summary>
-    ''' Führt die Aktion auf einem eigenen STA-Thread aus und beantwortet dabei jede Meldung.
+    ''' Führt die Aktion auf einem eigenen STA-Thread aus, beantwortet dabei jede Meldung und
+    ''' schließt jeden modalen Bericht.
     ''' Offene Formulare des Threads werden danach geschlossen.
     ''' </summary>
     Public Sub AufSta(ByVal aktion As Action)
@@ -57,6 +60,10 @@ Public Module TestHilfe
                 antwort = If(Antworten.Count > 0, Antworten.Dequeue(), DialogResult.Yes)
                 f.DialogResult = antwort
                 Exit For
+            ElseIf f.Name.StartsWith("DSVAlpin_ReportViewer_") AndAlso f.Visible AndAlso f.Modal Then
+                Berichte.Add(f)
+                f.Close()
+                Exit For
             End If
         Next
     End Sub
@@ -69,6 +76,7 @@ Public Module TestHilfe
         If File.Exists(sPfad) Then File.Delete(sPfad)
         Meldungen.Clear()
         Antworten.Clear()
+        Berichte.Clear()
         Global.DRALEVIK.My.Settings("DralevikConnectionString") = Jet & Application.StartupPath & "\Dralevik.mdb"
         AufSta(Sub() Call New Global.DRALEVIK.DB().CreateAccessDatabase())
     End Sub
