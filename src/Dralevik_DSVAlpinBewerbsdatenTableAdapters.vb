@@ -20,12 +20,7 @@ Namespace Dralevik_DSVAlpinBewerbsdatenTableAdapters
         ''' </summary>
         ''' <returns>Anzahl der gelesenen Zeilen</returns>
         Public Overridable Function Fill(ByVal dataTable As Dralevik_DSVAlpinBewerbsdaten.DSVAlpinBewerbsdatenDataTable, ByVal RennNr As String) As Integer
-            Dim aConn As New OleDb.OleDbConnection
-            Dim aCmd As OleDb.OleDbCommand
-            Dim adapter As OleDb.OleDbDataAdapter
             Dim strSQL As String
-
-            aConn.ConnectionString = CStr(My.Settings("DralevikConnectionString"))
 
             strSQL = "SELECT RennNr, Saison, OrganisatorName, OrganisatorLSV, Datum, Veranstaltung, Disziplin, " &
                  "SchiedsrichterName, SchiedsrichterVereinVerband, RennleiterName, RennleiterVereinVerband, " &
@@ -54,22 +49,7 @@ Namespace Dralevik_DSVAlpinBewerbsdatenTableAdapters
                  "Penalty_WeiblichZeitueberschreitung, Penalty_MaennlichNIZ, Penalty_MaennlichDQ, " &
                  "Penalty_MaennlichZeitueberschreitung " &
                  "FROM DSVAlpinBewerbsdaten WHERE RennNr = ?"
-            aCmd = New OleDb.OleDbCommand(strSQL, aConn)
-            ' RennNr geht als Parameter (?) hinein.
-            aCmd.Parameters.AddWithValue("?", If(RennNr, String.Empty))
-
-            If ClearBeforeFill Then
-                dataTable.Clear()
-            End If
-
-            Try
-                aConn.Open()
-                adapter = New OleDb.OleDbDataAdapter(aCmd)
-                Fill = adapter.Fill(dataTable)
-                aConn.Close()
-            Finally
-                If aConn IsNot Nothing Then aConn.Dispose()
-            End Try
+            Return TableAdapterFuellen.Fuellen(dataTable, ClearBeforeFill, strSQL, If(RennNr, String.Empty))
 
         End Function
 

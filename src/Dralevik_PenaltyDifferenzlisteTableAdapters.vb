@@ -20,32 +20,14 @@ Namespace Dralevik_PenaltyDifferenzlisteTableAdapters
         ''' </summary>
         ''' <returns>Anzahl der gelesenen Zeilen</returns>
         Public Overridable Function Fill(ByVal dataTable As Dralevik_PenaltyDifferenzliste.DSVAlpinPenaltyDQorNIZDataTable) As Integer
-            Dim aConn As New OleDb.OleDbConnection
-            Dim aCmd As OleDb.OleDbCommand
-            Dim adapter As OleDb.OleDbDataAdapter
             Dim strSQL As String
-
-            aConn.ConnectionString = CStr(My.Settings("DralevikConnectionString"))
 
             strSQL = "SELECT DSVAlpinPenaltyZUoderDQoderNIZ.RennNr AS RennNr, DSVAlpinPenaltyZUoderDQoderNIZ.durchgang AS durchgang, " &
                  "DSVAlpinPenaltyZUoderDQoderNIZ.startnr AS startnr, DSVAlpinPenaltyZUoderDQoderNIZ.ergcode AS ergcode, " &
                  "tblTeilnehmer.sex AS sex, tblTeilnehmer.nachname AS nachname, tblTeilnehmer.vorname AS vorname " &
                  "FROM DSVAlpinPenaltyZUoderDQoderNIZ LEFT JOIN tblTeilnehmer ON tblTeilnehmer.startnr = DSVAlpinPenaltyZUoderDQoderNIZ.startnr " &
                  "ORDER BY DSVAlpinPenaltyZUoderDQoderNIZ.durchgang, DSVAlpinPenaltyZUoderDQoderNIZ.startnr"
-            aCmd = New OleDb.OleDbCommand(strSQL, aConn)
-
-            If ClearBeforeFill Then
-                dataTable.Clear()
-            End If
-
-            Try
-                aConn.Open()
-                adapter = New OleDb.OleDbDataAdapter(aCmd)
-                Fill = adapter.Fill(dataTable)
-                aConn.Close()
-            Finally
-                If aConn IsNot Nothing Then aConn.Dispose()
-            End Try
+            Return TableAdapterFuellen.Fuellen(dataTable, ClearBeforeFill, strSQL)
 
         End Function
 

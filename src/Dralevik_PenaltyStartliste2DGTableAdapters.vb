@@ -20,32 +20,14 @@ Namespace Dralevik_PenaltyStartliste2DGTableAdapters
         ''' </summary>
         ''' <returns>Anzahl der gelesenen Zeilen</returns>
         Public Overridable Function Fill(ByVal dataTable As Dralevik_PenaltyStartliste2DG.tblTeilnehmerDataTable) As Integer
-            Dim aConn As New OleDb.OleDbConnection
-            Dim aCmd As OleDb.OleDbCommand
-            Dim adapter As OleDb.OleDbDataAdapter
             Dim strSQL As String
-
-            aConn.ConnectionString = CStr(My.Settings("DralevikConnectionString"))
 
             strSQL = "SELECT id, zugewiesen, sex, nachname, vorname, startnr, verein, nation, jahrgang, klasse, mannschaft, svid, " &
                  "Zeit1, Zeit2, ZeitGesamt, Punktewertung, PlatzProGeschlecht, PunkteProGeschlecht, Ort, Ausrichter, " &
                  "Bewerbsbezeichnung, Bewerbsnummer, Disziplin, Auswertung, Timing, Version, " &
                  "Zeit1Zeitueberschreitung, Zeit2Zeitueberschreitung, startpos2dg, DG1PenaltyBemerkung " &
                  "FROM tblTeilnehmer WHERE startpos2dg IS NOT NULL ORDER BY sex, startpos2dg"
-            aCmd = New OleDb.OleDbCommand(strSQL, aConn)
-
-            If ClearBeforeFill Then
-                dataTable.Clear()
-            End If
-
-            Try
-                aConn.Open()
-                adapter = New OleDb.OleDbDataAdapter(aCmd)
-                Fill = adapter.Fill(dataTable)
-                aConn.Close()
-            Finally
-                If aConn IsNot Nothing Then aConn.Dispose()
-            End Try
+            Return TableAdapterFuellen.Fuellen(dataTable, ClearBeforeFill, strSQL)
 
         End Function
 

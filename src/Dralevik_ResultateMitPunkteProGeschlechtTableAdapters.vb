@@ -20,31 +20,13 @@ Namespace Dralevik_ResultateMitPunkteProGeschlechtTableAdapters
         ''' </summary>
         ''' <returns>Anzahl der gelesenen Zeilen</returns>
         Public Overridable Function Fill(ByVal dataTable As Dralevik_ResultateMitPunkteProGeschlecht.tblTeilnehmerDataTable) As Integer
-            Dim aConn As New OleDb.OleDbConnection
-            Dim aCmd As OleDb.OleDbCommand
-            Dim adapter As OleDb.OleDbDataAdapter
             Dim strSQL As String
-
-            aConn.ConnectionString = CStr(My.Settings("DralevikConnectionString"))
 
             strSQL = "SELECT id, zugewiesen, sex, nachname, vorname, verein, nation, jahrgang, klasse, mannschaft, svid, " &
                  "Zeit1, Zeit2, ZeitGesamt, PlatzProGeschlecht, PunkteProGeschlecht, " &
                  "Bewerbsbezeichnung, Bewerbsnummer, Disziplin, Ort, Ausrichter, Auswertung, Timing, Version " &
                  "FROM tblTeilnehmer WHERE PlatzProGeschlecht > 0 ORDER BY sex, PlatzProGeschlecht"
-            aCmd = New OleDb.OleDbCommand(strSQL, aConn)
-
-            If ClearBeforeFill Then
-                dataTable.Clear()
-            End If
-
-            Try
-                aConn.Open()
-                adapter = New OleDb.OleDbDataAdapter(aCmd)
-                Fill = adapter.Fill(dataTable)
-                aConn.Close()
-            Finally
-                If aConn IsNot Nothing Then aConn.Dispose()
-            End Try
+            Return TableAdapterFuellen.Fuellen(dataTable, ClearBeforeFill, strSQL)
 
         End Function
 
