@@ -1004,17 +1004,17 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ''' <summary>
-        ''' Für Werte, die in DATE-Spalten gehen, macht Jet aus Text ein Datum (nach den
-        ''' Ländereinstellungen). Hier wird solcher Text als ISO-Datum gespeichert, das
-        ''' Mono.Data.Sqlite wieder als DateTime liest. Bei Parametern wird die Art der Zielspalte
-        ''' für das Binden gemerkt.
+        ''' Für Werte, die in DATE-, Zahl- und Ja/Nein-Spalten gehen, wandelt Jet Text um (nach den
+        ''' Ländereinstellungen) und lehnt ab, was nicht passt. Hier wird solcher Text umgewandelt
+        ''' (ein Datum als ISO-Text, den Mono.Data.Sqlite wieder als DateTime liest). Bei Parametern
+        ''' wird die Art der Zielspalte für das Binden gemerkt.
         ''' </summary>
         Private Shared Sub ZieleAuswerten(ByVal t As String, ByVal literale As List(Of String), ByVal erg As JetUebersetzung,
                                           ByVal ziele As Dictionary(Of String, String), ByVal verbindung As OleDbConnection)
             Dim typen As Dictionary(Of String, String)
             Dim art As String
             Dim m As Match
-            Dim datum As DateTime
+            Dim wert As Object
 
             If erg.Tabelle = "" Then Return
             typen = verbindung.SpaltenTypen(erg.Tabelle)
@@ -1026,8 +1026,10 @@ Namespace Global.System.Data.OleDb
                 If m.Success Then erg.ParameterArt(CInt(m.Groups(1).Value)) = art
 
                 m = Regex.Match(paar.Value, "^" & LiteralMuster & "$")
-                If m.Success AndAlso art = "DATE" AndAlso DatumLesen(literale(CInt(m.Groups(1).Value)), datum) Then
-                    literale(CInt(m.Groups(1).Value)) = DatumText(datum)
+                If m.Success AndAlso (art = "DATE" OrElse art = "BOOL" OrElse art = "INT" OrElse art = "REAL") Then
+                    ' wirft wie Jet, wenn der Text nicht in den Typ der Spalte passt
+                    wert = ParameterWert(literale(CInt(m.Groups(1).Value)), art)
+                    If Not TypeOf wert Is DBNull Then literale(CInt(m.Groups(1).Value)) = Convert.ToString(wert, CultureInfo.InvariantCulture)
                 End If
             Next
         End Sub
@@ -1118,7 +1120,8 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' Wert eines Parameters so, wie Jet ihn speichern würde: True = -1, Datum als ISO-Text;
-        ''' Text für DATE-, Zahl- und Ja/Nein-Spalten wird umgewandelt, leerer Text dort zu NULL.
+        ''' Text für DATE-, Zahl- und Ja/Nein-Spalten wird umgewandelt, leerer Text dort zu NULL;
+        ''' Text, der sich nicht umwandeln lässt, lehnt Jet mit einem Typkonflikt ab.
         ''' </summary>
         Friend Shared Function ParameterWert(ByVal wert As Object, ByVal art As String) As Object
             Dim text As String
@@ -1150,8 +1153,10 @@ Namespace Global.System.Data.OleDb
                     If Long.TryParse(text.Trim(), NumberStyles.Integer, CultureInfo.InvariantCulture, ganz) Then Return ganz
                     If Double.TryParse(text, NumberStyles.Float, CultureInfo.CurrentCulture, zahl) OrElse
                        Double.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, zahl) Then Return zahl
+                Case Else
+                    Return text
             End Select
-            Return text
+            Throw New OleDbException("Datentypen in Kriterienausdruck unverträglich.")
         End Function
 
         ''' <summary>

@@ -52,4 +52,44 @@ Public Class SchiedsrichterberichtTests
         Assert.Equal(2, Meldungen.Count)
     End Sub
 
+    <Fact>
+    Public Sub UnpassenderTextWirdAbgelehntUndNichtsGespeichert()
+        Dim sPfad As String
+        Dim zeile As DataRow
+
+        DralevikDbErstellen()
+        sPfad = BewerbsdateiErstellen()
+        Laeufer(sPfad, 1, "W", "Huber", "GER", "SC Oberstdorf")
+        Zeit(sPfad, 1, 2, 1, 0, 61.5)
+        Zeit(sPfad, 1, 2, 2, 0, 60.25)
+
+        AufSta(Sub()
+                   BewerbOeffnen(sPfad)
+                   Dim imp = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_ResultateImportieren
+                   imp.Show()
+                   imp.ComboBox_Disziplinname.SelectedIndex = 0
+                   imp.Button_ResultateImportieren.PerformClick()
+
+                   ' Datum und Zahl, die Jet nicht umwandeln kann: die ganze Änderung wird abgelehnt
+                   Dim f = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_Schiedsrichterbericht
+                   f.Show()
+                   f.TextBox_SchiedsrichterName.Text = "Eva Richter"
+                   f.TextBox_Datum.Text = "32.13.2026"
+                   f.Button_SchiedsrichterberichtAnzeigen.PerformClick()
+                   f.Close()
+                   f = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_Schiedsrichterbericht
+                   f.Show()
+                   f.TextBox_AnzahlTeilnehmer.Text = "sieben"
+                   f.Button_SchiedsrichterberichtAnzeigen.PerformClick()
+                   f.Close()
+               End Sub)
+
+        Assert.Equal({"Datentypen in Kriterienausdruck unverträglich.", "Datentypen in Kriterienausdruck unverträglich."}, Meldungen.Skip(2))
+        ' beide Berichte öffnen mit den Daten des Imports
+        zeile = DirectCast(Berichte.Last(), Global.DRALEVIK.DSVAlpin_ReportViewer_Schiedsrichterbericht).Dralevik_DSVAlpinBewerbsdaten.Tables("DSVAlpinBewerbsdaten").Rows(0)
+        Assert.Equal(New Date(2026, 1, 17), CDate(zeile("Datum")))
+        Assert.Equal(1, CInt(zeile("AnzahlTeilnehmer")))
+        Assert.NotEqual("Eva Richter", zeile("SchiedsrichterName").ToString())
+    End Sub
+
 End Class
