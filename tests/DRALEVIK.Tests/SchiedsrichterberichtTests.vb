@@ -8,19 +8,11 @@ Public Class SchiedsrichterberichtTests
         Dim sPfad As String
         Dim zeile As DataRow
 
-        DralevikDbErstellen()
-        sPfad = BewerbsdateiErstellen()
+        sPfad = BewerbsdateiMitLaeufer()
         Ausfuehren(Jet & sPfad, "INSERT INTO tblListenkopf VALUES (2, 3, 'Hans Schiri')")
-        Laeufer(sPfad, 1, "W", "Huber", "GER", "SC Oberstdorf")
-        Zeit(sPfad, 1, 2, 1, 0, 61.5)
-        Zeit(sPfad, 1, 2, 2, 0, 60.25)
 
         AufSta(Sub()
-                   BewerbOeffnen(sPfad)
-                   Dim imp = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_ResultateImportieren
-                   imp.Show()
-                   imp.ComboBox_Disziplinname.SelectedIndex = 0
-                   imp.Button_ResultateImportieren.PerformClick()
+                   RiesentorlaufImportieren(sPfad)
 
                    ' Vom Import gefüllt; Funkverbindung schreibt der Import nicht
                    Dim f = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_Schiedsrichterbericht
@@ -57,18 +49,10 @@ Public Class SchiedsrichterberichtTests
         Dim sPfad As String
         Dim zeile As DataRow
 
-        DralevikDbErstellen()
-        sPfad = BewerbsdateiErstellen()
-        Laeufer(sPfad, 1, "W", "Huber", "GER", "SC Oberstdorf")
-        Zeit(sPfad, 1, 2, 1, 0, 61.5)
-        Zeit(sPfad, 1, 2, 2, 0, 60.25)
+        sPfad = BewerbsdateiMitLaeufer()
 
         AufSta(Sub()
-                   BewerbOeffnen(sPfad)
-                   Dim imp = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_ResultateImportieren
-                   imp.Show()
-                   imp.ComboBox_Disziplinname.SelectedIndex = 0
-                   imp.Button_ResultateImportieren.PerformClick()
+                   RiesentorlaufImportieren(sPfad)
 
                    ' Datum und Zahl, die Jet nicht umwandeln kann: die ganze Änderung wird abgelehnt
                    Dim f = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_Schiedsrichterbericht
@@ -90,6 +74,33 @@ Public Class SchiedsrichterberichtTests
         Assert.Equal(New Date(2026, 1, 17), CDate(zeile("Datum")))
         Assert.Equal(1, CInt(zeile("AnzahlTeilnehmer")))
         Assert.NotEqual("Eva Richter", zeile("SchiedsrichterName").ToString())
+    End Sub
+
+    ''' <summary>
+    ''' Bewerbsdatei mit einer Läuferin und ihren zwei Läufen im Riesentorlauf.
+    ''' </summary>
+    Private Shared Function BewerbsdateiMitLaeufer() As String
+        Dim sPfad As String
+
+        DralevikDbErstellen()
+        sPfad = BewerbsdateiErstellen()
+        Laeufer(sPfad, 1, "W", "Huber", "GER", "SC Oberstdorf")
+        Zeit(sPfad, 1, 2, 1, 0, 61.5)
+        Zeit(sPfad, 1, 2, 2, 0, 60.25)
+        Return sPfad
+    End Function
+
+    ''' <summary>
+    ''' Öffnet den Bewerb und importiert die Resultate des Riesentorlaufs (im STA-Thread).
+    ''' </summary>
+    Private Shared Sub RiesentorlaufImportieren(ByVal sPfad As String)
+        Dim imp As Global.DRALEVIK.DSVAlpin_ResultateImportieren
+
+        BewerbOeffnen(sPfad)
+        imp = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_ResultateImportieren
+        imp.Show()
+        imp.ComboBox_Disziplinname.SelectedIndex = 0
+        imp.Button_ResultateImportieren.PerformClick()
     End Sub
 
 End Class
