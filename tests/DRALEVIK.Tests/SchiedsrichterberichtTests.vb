@@ -69,7 +69,8 @@ Public Class SchiedsrichterberichtTests
                End Sub)
 
         Assert.Equal({"Datentypen in Kriterienausdruck unverträglich.", "Datentypen in Kriterienausdruck unverträglich."}, Meldungen.Skip(2))
-        ' beide Berichte öffnen mit den Daten des Imports
+        ' beide Berichte öffnen, mit den Daten des Imports
+        Assert.Equal(2, Berichte.Count)
         zeile = DirectCast(Berichte.Last(), Global.DRALEVIK.DSVAlpin_ReportViewer_Schiedsrichterbericht).Dralevik_DSVAlpinBewerbsdaten.Tables("DSVAlpinBewerbsdaten").Rows(0)
         Assert.Equal(New Date(2026, 1, 17), CDate(zeile("Datum")))
         Assert.Equal(1, CInt(zeile("AnzahlTeilnehmer")))
