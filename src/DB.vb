@@ -1406,7 +1406,7 @@ Public Class DB
             PunkteschemaInsert("WC-30", 28, 3)
             PunkteschemaInsert("WC-30", 29, 2)
             PunkteschemaInsert("WC-30", 30, 1)
-            Progress.ProgressBar1.Value = 5
+            Progress.ProgressBar1.Value = 8
 
         Catch ex As COMException
             ' Only COMException is caught here; the message is traced and the method goes on to
@@ -1462,7 +1462,9 @@ Public Class DB
             reader.Read()
             ' Anzahl is the alias given in the query above. Zero means the scheme and place pair
             ' is not stored yet.
-            If reader.Item("Anzahl") = 0 Then
+            Dim iAnzahl As Integer = CInt(reader.Item("Anzahl"))
+            reader.Close()
+            If iAnzahl = 0 Then
                 'insert data
                 sTableQuery = "INSERT INTO Punkteschema (Punkteschema, Platz, Punkte) VALUES (?, ?, ?)"
                 ' A fresh command is built because the first one still carries the select text and
