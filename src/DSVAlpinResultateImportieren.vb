@@ -107,9 +107,9 @@ Public Class DSVAlpinResultateImportieren
             ProgressBar1.Value = 0
             ProgressBar1.Step = 1
 
-            ' The selected item is the discipline name. It is stored on the main window and used
+            ' The combo box text is the discipline name, picked or typed. It is stored on the main window and used
             ' as the key for looking up the type.
-            Dim disziplinname As String = ComboBox_Disziplinname.SelectedItem.ToString
+            Dim disziplinname As String = ComboBox_Disziplinname.Text
 
             Dim dbConn As New OleDbConnection
             Dim dbCmd As New OleDbCommand
@@ -132,7 +132,7 @@ Public Class DSVAlpinResultateImportieren
 
                 dbReader.Read()
                 ' Only the first row is read. If no type has this name, the read throws, the catch
-                ' shows the message, and DSVAlpinDisziplinTyp keeps its previous value.
+                ' shows the message, DSVAlpinDisziplinTyp keeps its previous value and the import stops.
                 Hauptmenue.DSVAlpinDisziplinTyp = CInt(dbReader("dtyp"))
 
                 dbReader.Close()
@@ -142,6 +142,9 @@ Public Class DSVAlpinResultateImportieren
                 Trace.TraceInformation(ex.Message)
                 Trace.Flush()
                 MsgBox(ex.Message)
+                Button_ResultateImportieren.Enabled = True
+                ProgressBar1.Visible = False
+                Exit Sub
             Finally
                 If dbConn IsNot Nothing Then
                     dbConn.Dispose()
