@@ -51,59 +51,65 @@ Public Class DSVAlpin_BewersdateiMitOriginalzeiten
             MDBtoDeleteScndDrg = System.IO.Path.GetDirectoryName(MDBvorMit2Durchgaengen) & "\" & DRALEVIK.Hauptmenue.DSVAlpinBewerbsname & "_Originalzeiten.mdb"
             FileCopy(MDBvorMit2Durchgaengen, MDBtoDeleteScndDrg)
 
-            MDBtoDeleteScndDrgDscnn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & MDBtoDeleteScndDrg
-            MDBtoDeleteScndDrgDscnn.Open()
+            Dim db As System.Data.OleDb.OleDbDataReader = Nothing
+            Try
+                MDBtoDeleteScndDrgDscnn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & MDBtoDeleteScndDrg
+                MDBtoDeleteScndDrgDscnn.Open()
 
-            Dim db As System.Data.OleDb.OleDbDataReader
-            ' Removes the copy's run-2 rows first, so the import below does not leave two sets of
-            ' run-2 times per racer.
-            Dim SQL2 As String = "DELETE FROM tblZeit WHERE durchgang = 2"
-            Dim myCommand As New System.Data.OleDb.OleDbCommand(SQL2, MDBtoDeleteScndDrgDscnn)
-            myCommand.ExecuteNonQuery()
+                ' Removes the copy's run-2 rows first, so the import below does not leave two sets of
+                ' run-2 times per racer.
+                Dim SQL2 As String = "DELETE FROM tblZeit WHERE durchgang = 2"
+                Dim myCommand As New System.Data.OleDb.OleDbCommand(SQL2, MDBtoDeleteScndDrgDscnn)
+                myCommand.ExecuteNonQuery()
 
-            MDBvorMit2DurchgaengenDscnn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Textbox_PfadDSVAlpin2.Text
-            MDBvorMit2DurchgaengenDscnn.Open()
+                MDBvorMit2DurchgaengenDscnn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Textbox_PfadDSVAlpin2.Text
+                MDBvorMit2DurchgaengenDscnn.Open()
 
-            MDBvorMit2DurchgaengenDbRead.Connection = MDBvorMit2DurchgaengenDscnn
-            MDBvorMit2DurchgaengenDbRead.CommandText = "select teilnehmer, disziplin, durchgang, ergcode, netto, disqualtext from tblZeit WHERE durchgang = 2"
+                MDBvorMit2DurchgaengenDbRead.Connection = MDBvorMit2DurchgaengenDscnn
+                MDBvorMit2DurchgaengenDbRead.CommandText = "select teilnehmer, disziplin, durchgang, ergcode, netto, disqualtext from tblZeit WHERE durchgang = 2"
 
-            db = MDBvorMit2DurchgaengenDbRead.ExecuteReader()
+                db = MDBvorMit2DurchgaengenDbRead.ExecuteReader()
 
 
-            While db.Read
-                Dim Teilnehmer As Integer
-                Dim Nettozeit As String
+                While db.Read
+                    Dim Teilnehmer As Integer
+                    Dim Nettozeit As String
 
-                Teilnehmer = db.Item("teilnehmer")
-                ' A null or zero netto becomes "0". Otherwise the comma becomes a point, so 52,31
-                ' reads "52.31". This string only drives the zero test for the netto parameter.
-                Nettozeit = IIf(CDec(IIf(IsDBNull(db.Item("netto")), 0, db.Item("netto"))) = 0, "0", Replace(db.Item("netto").ToString, ",", "."))
+                    Teilnehmer = db.Item("teilnehmer")
+                    ' A null or zero netto becomes "0". Otherwise the comma becomes a point, so 52,31
+                    ' reads "52.31". This string only drives the zero test for the netto parameter.
+                    Nettozeit = IIf(CDec(IIf(IsDBNull(db.Item("netto")), 0, db.Item("netto"))) = 0, "0", Replace(db.Item("netto").ToString, ",", "."))
 
-                ' OLE DB binds the ? placeholders by position, so parameters must be added in
-                ' column order. Their names are ignored.
-                SQL2 = "INSERT INTO tblZeit (teilnehmer, disziplin, durchgang, ergcode, netto, disqualtext) " & "VALUES (?, ?, ?, ?, ?, ?)"
-                Dim myCommand1 As New System.Data.OleDb.OleDbCommand(SQL2, MDBtoDeleteScndDrgDscnn)
-                myCommand1.Parameters.AddWithValue("@teilnehmer", db.Item("teilnehmer"))
-                myCommand1.Parameters.AddWithValue("@disziplin", db.Item("disziplin"))
-                myCommand1.Parameters.AddWithValue("@durchgang", db.Item("durchgang"))
-                myCommand1.Parameters.AddWithValue("@ergcode", db.Item("ergcode"))
-                myCommand1.Parameters.AddWithValue("@netto", IIf(Nettozeit = "0", 0, db.Item("netto")))
-                ' A null disqualtext is stored as a single space.
-                myCommand1.Parameters.AddWithValue("@disqualtext", IIf(IsDBNull(db.Item("disqualtext")), " ", db.Item("disqualtext")))
-                myCommand1.ExecuteNonQuery()
+                    ' OLE DB binds the ? placeholders by position, so parameters must be added in
+                    ' column order. Their names are ignored.
+                    SQL2 = "INSERT INTO tblZeit (teilnehmer, disziplin, durchgang, ergcode, netto, disqualtext) " & "VALUES (?, ?, ?, ?, ?, ?)"
+                    Dim myCommand1 As New System.Data.OleDb.OleDbCommand(SQL2, MDBtoDeleteScndDrgDscnn)
+                    myCommand1.Parameters.AddWithValue("@teilnehmer", db.Item("teilnehmer"))
+                    myCommand1.Parameters.AddWithValue("@disziplin", db.Item("disziplin"))
+                    myCommand1.Parameters.AddWithValue("@durchgang", db.Item("durchgang"))
+                    myCommand1.Parameters.AddWithValue("@ergcode", db.Item("ergcode"))
+                    myCommand1.Parameters.AddWithValue("@netto", IIf(Nettozeit = "0", 0, db.Item("netto")))
+                    ' A null disqualtext is stored as a single space.
+                    myCommand1.Parameters.AddWithValue("@disqualtext", IIf(IsDBNull(db.Item("disqualtext")), " ", db.Item("disqualtext")))
+                    myCommand1.ExecuteNonQuery()
 
-            End While
-            db.Close()
-            MDBvorMit2DurchgaengenDscnn.Close()
+                End While
+                db.Close()
+                MDBvorMit2DurchgaengenDscnn.Close()
 
-            '   Lösche die Zeiten des 2. Durchgangs von Laüfern, die im 1. Durchgang DNF oder DSQ haben (ergcode)
-            SQL2 = "DELETE FROM tblZeit WHERE durchgang = 2 AND teilnehmer IN (SELECT teilnehmer FROM tblZeit WHERE durchgang = 1 AND (ergcode = 2 OR ergcode = 3))"
-            ' This must follow the import, or the imported rows would bring the removed times
-            ' back.
-            Dim myCommand2 As New System.Data.OleDb.OleDbCommand(SQL2, MDBtoDeleteScndDrgDscnn)
-            myCommand2.ExecuteNonQuery()
+                '   Lösche die Zeiten des 2. Durchgangs von Laüfern, die im 1. Durchgang DNF oder DSQ haben (ergcode)
+                SQL2 = "DELETE FROM tblZeit WHERE durchgang = 2 AND teilnehmer IN (SELECT teilnehmer FROM tblZeit WHERE durchgang = 1 AND (ergcode = 2 OR ergcode = 3))"
+                ' This must follow the import, or the imported rows would bring the removed times
+                ' back.
+                Dim myCommand2 As New System.Data.OleDb.OleDbCommand(SQL2, MDBtoDeleteScndDrgDscnn)
+                myCommand2.ExecuteNonQuery()
 
-            MDBtoDeleteScndDrgDscnn.Close()
+                MDBtoDeleteScndDrgDscnn.Close()
+            Finally
+                If db IsNot Nothing Then db.Close()
+                MDBvorMit2DurchgaengenDscnn.Close()
+                MDBtoDeleteScndDrgDscnn.Close()
+            End Try
 
             MsgBox("Neue Bewerbsdatei " & MDBtoDeleteScndDrg & " erstellt.")
 
