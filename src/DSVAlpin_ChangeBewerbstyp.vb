@@ -47,6 +47,9 @@ Public Class DSVAlpin_ChangeBewerbstyp
             Trace.TraceInformation(ex.Message)
             Trace.Flush()
             MsgBox(ex.Message)
+        Finally
+            If myOleDbReader IsNot Nothing Then myOleDbReader.Close()
+            myOleDbConnection.Close()
         End Try
 
     End Sub
@@ -95,6 +98,7 @@ Public Class DSVAlpin_ChangeBewerbstyp
         Dim SQLcommand As String
         Dim myDSVAlpin As DSVAlpin
 
+        If ComboBox_NeuerBewerbstyp.SelectedItem Is Nothing Then Exit Sub
         newtypname = ComboBox_NeuerBewerbstyp.SelectedItem.ToString
 
         'Wenn der Bewerbstyp nicht verändert wurde beenden
@@ -104,7 +108,7 @@ Public Class DSVAlpin_ChangeBewerbstyp
             Exit Sub
         End If
 
-        ' Disabled against a second click. The form closes afterwards, so it is not re-enabled.
+        ' Disabled against a second click. It is re-enabled only if the update fails.
         Button_BewerbstypAendern.Enabled = False
 
         'Neue typ-Nummer mit typnam abrufen
@@ -125,11 +129,15 @@ Public Class DSVAlpin_ChangeBewerbstyp
             Trace.TraceInformation(ex.Message)
             Trace.Flush()
             MsgBox(ex.Message)
+            Button_BewerbstypAendern.Enabled = True
+            Exit Sub
+        Finally
+            myOleDbConnection.Close()
         End Try
 
         'Alle Daten aus der DSVAlpin-Tabelle löschen, damit der Bewerb neu importiert werden kann.
         myDSVAlpin = New DSVAlpin
-        ' This runs after the UPDATE whether or not it succeeded, because that exception is caught
+        ' This runs only after the UPDATE succeeded, because a failed UPDATE leaves the sub
         ' above.
         myDSVAlpin.DatenLoeschen()
         myDSVAlpin = Nothing
