@@ -55,6 +55,7 @@ Public Class DSVAlpin_Oeffnen
             ' message and the main menu is left unchanged.
             If antwortMDBTesten.Length > 0 Then
                 MsgBox(antwortMDBTesten)
+                Button_DSVAlpin_Oeffnen.Enabled = True
                 Exit Sub
             End If
 
