@@ -6,6 +6,8 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class DSVAlpin_ResultateImportieren
 
+    Private BewerbsdatenImportiert As Boolean
+
     Private Sub DSVAlpinResultateImportieren_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The button is re-enabled on every load, since a running import disables it and never
         ' enables it again before the form closes.
@@ -83,7 +85,7 @@ Public Class DSVAlpin_ResultateImportieren
             ProgressBar1.Step = 1
             '
             '---- Ermitteln des gewählten Disziplinnamens
-            Disziplinname = ComboBox_Disziplinname.SelectedItem.ToString
+            Disziplinname = ComboBox_Disziplinname.Text
             ' The chosen name is stored before the dtyp lookup, so Hauptmenue holds it even if
             ' that lookup fails.
             Hauptmenue.DSVAlpinDisziplinName = Disziplinname
@@ -103,8 +105,7 @@ Public Class DSVAlpin_ResultateImportieren
                 Reader = Command.ExecuteReader
                 Reader.Read()
                 ' The result of Read is not checked. If no dtyp matches, Item throws, the catch
-                ' shows the message, and the import below goes on with whatever
-                ' DSVAlpinDisziplinTyp already held.
+                ' shows the message, and the import stops there.
                 Hauptmenue.DSVAlpinDisziplinTyp = Reader.Item("dtyp")
                 Reader.Close()
                 Connection.Close()
@@ -113,6 +114,9 @@ Public Class DSVAlpin_ResultateImportieren
                 Trace.TraceInformation(ex.Message)
                 Trace.Flush()
                 MsgBox(ex.Message)
+                Button_ResultateImportieren.Enabled = True
+                ProgressBar1.Visible = False
+                Exit Sub
             Finally
                 If Connection IsNot Nothing Then
                     Connection.Dispose()
@@ -125,6 +129,11 @@ Public Class DSVAlpin_ResultateImportieren
             '---- Alle Bewerbsdaten zunächst in die Bewerbsdatentabelle 
             '     aus der Listenkopf übertragen
             Call ImportiereBewerbsdaten()
+            If Not BewerbsdatenImportiert Then
+                Button_ResultateImportieren.Enabled = True
+                ProgressBar1.Visible = False
+                Exit Sub
+            End If
             '
             '---- Die Labels in der Benutzeroberfläche auffrischen 
             '     Nach der Eingabe des Bewerbsbezeichnung durch den Importmodul ist jetzt der Wert vorhanden
@@ -160,7 +169,7 @@ Public Class DSVAlpin_ResultateImportieren
             '
             DSVAlp = Nothing
             ' This message appears whenever the steps return. Errors inside ImportiereBewerbsdaten
-            ' and the dtyp lookup are shown there and do not stop the sequence.
+            ' and the dtyp lookup are shown there and stop the sequence before any deletion.
             MsgBox("Die Resultate der Disziplin wurden erfolgreich importiert!")
 
             '---- Nach Import Fenster schließen und wieder ins Hauptmenue zurückkehren
@@ -245,6 +254,7 @@ Public Class DSVAlpin_ResultateImportieren
         RSCommand.Connection = RSConnection
         ALCommand.Connection = ALConnection
 
+        BewerbsdatenImportiert = False
         Try
             ALConnection.Open()
             ' Both databases stay open together. ALConnection is the Dralevik target and
@@ -572,6 +582,7 @@ Public Class DSVAlpin_ResultateImportieren
             ' These two values are set only if everything above ran without an exception.
             Hauptmenue.DSVAlpinDisziplinAuswertung = EDVKampfrichterName
             Hauptmenue.DSVAlpinDisziplinTiming = EDVKampfrichterLV
+            BewerbsdatenImportiert = True
 
         Catch ex As Exception
             Trace.TraceInformation(ex.Message)

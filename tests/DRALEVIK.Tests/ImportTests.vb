@@ -45,9 +45,16 @@ Public Class ImportTests
                    f.Button_ResultateImportieren.PerformClick()
                    Assert.Equal("GS0815", Global.DRALEVIK.My.MyProject.Forms.Hauptmenue_Bewerbsdatei.TextBox_DSVAlpinDisziplinBewerbsnummer.Text)
                    Assert.True(h.ToolStripMenuItem_DSVAlpin_Ergebnislisten.Enabled)
+
+                   ' Ein vertippter Disziplinname : Meldung, der Import hält vor dem Löschen an
+                   f = Global.DRALEVIK.My.MyProject.Forms.DSVAlpin_ResultateImportieren
+                   f.Show()
+                   f.ComboBox_Disziplinname.Text = "Riesentorlauff"
+                   f.Button_ResultateImportieren.PerformClick()
+                   Assert.True(f.Button_ResultateImportieren.Enabled)
                End Sub)
 
-        Assert.Equal(2, Meldungen.Count)
+        Assert.Equal(4, Meldungen.Count)
         Assert.Equal("Die Resultate der Disziplin wurden erfolgreich importiert!", Meldungen(1))
         dt = Teilnehmer()
         Assert.Equal(5, dt.Rows.Count)
