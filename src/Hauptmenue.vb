@@ -380,6 +380,7 @@ Public Class Hauptmenue
         ' Auslesen aller Zeilen
         '
         iGesamtZeilen = FileLineCount(sLSVPfad) - 1
+        Dim sr_saver As StreamReader = Nothing
 
         Try
             '
@@ -399,8 +400,8 @@ Public Class Hauptmenue
             '
             ' Definition Stream & Reader
             '
-            Dim fs As New FileStream(sLSVPfad, FileMode.OpenOrCreate, FileAccess.ReadWrite)
-            Dim sr_saver As New StreamReader(fs)
+            Dim fs As New FileStream(sLSVPfad, FileMode.Open, FileAccess.Read)
+            sr_saver = New StreamReader(fs)
             sr_saver.BaseStream.Seek(0, SeekOrigin.Begin)
 
             Dim dtLSVImportdatum As Date
@@ -499,8 +500,13 @@ Public Class Hauptmenue
         Catch ex As Exception
             Trace.TraceInformation(ex.Message)
             Trace.Flush()
+            Progress.Close()
+            MsgBox("Fehler beim Einlesen der Punkteliste in Zeile " & iRowCounter.ToString & ":" & vbCrLf & ex.Message)
 
         Finally
+            If sr_saver IsNot Nothing Then
+                sr_saver.Dispose()
+            End If
             If cnt IsNot Nothing Then
                 cnt.Dispose()
             End If
@@ -528,7 +534,7 @@ Public Class Hauptmenue
                 Do
                     ' Counts CR bytes (13) only, so a file with LF-only line endings gives 0, and
                     ' a last line without a trailing CR is not counted.
-                    newlineIndex = Array.IndexOf(buffer, CType(13, Byte), newlineIndex + 1, bytesRead - newlineIndex)
+                    newlineIndex = Array.IndexOf(buffer, CType(13, Byte), newlineIndex + 1, bytesRead - newlineIndex - 1)
                     If newlineIndex >= 0 Then
                         FileLineCount += 1
                     End If
