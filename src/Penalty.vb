@@ -215,7 +215,7 @@ Public Class Penalty
         ' the properties show them after the call.
         Dim myConn As OleDbConnection = New OleDbConnection
         Dim myCommand As OleDbCommand = New OleDbCommand
-        Dim myReader As OleDbDataReader
+        Dim myReader As OleDbDataReader = Nothing
         Dim strSQL As String
         Dim Disziplin As Integer
 
@@ -225,104 +225,110 @@ Public Class Penalty
         myConn.ConnectionString = My.Settings.DralevikConnectionString
         myCommand.Connection = myConn
         myConn.Open()
+        Try
 
-        ' Ascending ORDER BY netto with TOP 1 gives the fastest time among women's rows with
-        ' Ergcode 0 in this run and discipline. Only the first row is read, so when times are
-        ' equal, the row the database returns first wins.
-        myCommand.CommandText = "SELECT TOP 1 tblTeilnehmer.Nachname, tblTeilnehmer.Vorname, tblTeilnehmer.sex, tblTeilnehmer.startnr, tblZeit.netto " & _
-            "FROM tblTeilnehmer INNER JOIN tblZeit ON tblZeit.teilnehmer = tblTeilnehmer.id WHERE tblTeilnehmer.sex = 'W' AND tblZeit.Durchgang = " & _
-            Durchgang.ToString() & " AND tblZeit.Ergcode = 0 AND tblZeit.Disziplin = " & Disziplin & " ORDER BY tblZeit.netto"
-        myReader = myCommand.ExecuteReader()
-        ' Read's result is not checked. If no woman has a row with Ergcode 0 in this run and
-        ' discipline, the column access below throws and nothing is written to the database.
-        myReader.Read()
-        mp_Penalty_BestzeitWeiblichNachname = CStr(myReader("Nachname"))
-        mp_Penalty_BestzeitWeiblichVorname = CStr(myReader("Vorname"))
-        mp_Penalty_BestzeitWeiblichStnr = CStr(myReader("startnr"))
-        mp_Penalty_BestzeitWeiblichNetto = CDbl(myReader("netto"))
-        mp_Penalty_BestzeitWeiblichNetto20 = (mp_Penalty_BestzeitWeiblichNetto * 0.2)
-        ' The limit is 120 % of the best time, and Netto20 is the 20 % margin on its own. For
-        ' example, a best time of 50.00 s gives Netto20 10.00 and Penalty 60.00.
-        mp_Penalty_BestzeitWeiblichPenalty = (mp_Penalty_BestzeitWeiblichNetto * 1.2)
-        myReader.Close()
+            ' Ascending ORDER BY netto with TOP 1 gives the fastest time among women's rows with
+            ' Ergcode 0 in this run and discipline. Only the first row is read, so when times are
+            ' equal, the row the database returns first wins.
+            myCommand.CommandText = "SELECT TOP 1 tblTeilnehmer.Nachname, tblTeilnehmer.Vorname, tblTeilnehmer.sex, tblTeilnehmer.startnr, tblZeit.netto " & _
+                "FROM tblTeilnehmer INNER JOIN tblZeit ON tblZeit.teilnehmer = tblTeilnehmer.id WHERE tblTeilnehmer.sex = 'W' AND tblZeit.Durchgang = " & _
+                Durchgang.ToString() & " AND tblZeit.Ergcode = 0 AND tblZeit.Disziplin = " & Disziplin & " ORDER BY tblZeit.netto"
+            myReader = myCommand.ExecuteReader()
+            ' Read's result is not checked. If no woman has a row with Ergcode 0 in this run and
+            ' discipline, the column access below throws and nothing is written to the database.
+            myReader.Read()
+            mp_Penalty_BestzeitWeiblichNachname = CStr(myReader("Nachname"))
+            mp_Penalty_BestzeitWeiblichVorname = CStr(myReader("Vorname"))
+            mp_Penalty_BestzeitWeiblichStnr = CStr(myReader("startnr"))
+            mp_Penalty_BestzeitWeiblichNetto = CDbl(myReader("netto"))
+            mp_Penalty_BestzeitWeiblichNetto20 = (mp_Penalty_BestzeitWeiblichNetto * 0.2)
+            ' The limit is 120 % of the best time, and Netto20 is the 20 % margin on its own. For
+            ' example, a best time of 50.00 s gives Netto20 10.00 and Penalty 60.00.
+            mp_Penalty_BestzeitWeiblichPenalty = (mp_Penalty_BestzeitWeiblichNetto * 1.2)
+            myReader.Close()
 
-        ' Bestzeit besten männlichen Teilnehmer finden
-        myCommand.CommandText = "SELECT TOP 1 tblTeilnehmer.Nachname, tblTeilnehmer.Vorname, tblTeilnehmer.sex, tblTeilnehmer.startnr, tblZeit.netto " & _
-            "FROM tblTeilnehmer INNER JOIN tblZeit ON tblZeit.teilnehmer = tblTeilnehmer.id WHERE tblTeilnehmer.sex = 'M' AND tblZeit.Durchgang = " & _
-            Durchgang.ToString() & " AND tblZeit.Ergcode = 0 AND tblZeit.Disziplin = " & Disziplin & " ORDER BY tblZeit.netto"
-        ' This is the same query for men. If no man qualifies, the read below throws after the
-        ' women's values are already in the fields but before anything is written.
-        myReader = myCommand.ExecuteReader()
-        myReader.Read()
-        mp_Penalty_BestzeitMaennlichNachname = CStr(myReader("Nachname"))
-        mp_Penalty_BestzeitMaennlichVorname = CStr(myReader("Vorname"))
-        mp_Penalty_BestzeitMaennlichStnr = CStr(myReader("startnr"))
-        mp_Penalty_BestzeitMaennlichNetto = CDbl(myReader("netto"))
-        mp_Penalty_BestzeitMaennlichNetto20 = (mp_Penalty_BestzeitMaennlichNetto * 0.2)
-        mp_Penalty_BestzeitMaennlichPenalty = (mp_Penalty_BestzeitMaennlichNetto * 1.2)
-        myReader.Close()
+            ' Bestzeit besten männlichen Teilnehmer finden
+            myCommand.CommandText = "SELECT TOP 1 tblTeilnehmer.Nachname, tblTeilnehmer.Vorname, tblTeilnehmer.sex, tblTeilnehmer.startnr, tblZeit.netto " & _
+                "FROM tblTeilnehmer INNER JOIN tblZeit ON tblZeit.teilnehmer = tblTeilnehmer.id WHERE tblTeilnehmer.sex = 'M' AND tblZeit.Durchgang = " & _
+                Durchgang.ToString() & " AND tblZeit.Ergcode = 0 AND tblZeit.Disziplin = " & Disziplin & " ORDER BY tblZeit.netto"
+            ' This is the same query for men. If no man qualifies, the read below throws after the
+            ' women's values are already in the fields but before anything is written.
+            myReader = myCommand.ExecuteReader()
+            myReader.Read()
+            mp_Penalty_BestzeitMaennlichNachname = CStr(myReader("Nachname"))
+            mp_Penalty_BestzeitMaennlichVorname = CStr(myReader("Vorname"))
+            mp_Penalty_BestzeitMaennlichStnr = CStr(myReader("startnr"))
+            mp_Penalty_BestzeitMaennlichNetto = CDbl(myReader("netto"))
+            mp_Penalty_BestzeitMaennlichNetto20 = (mp_Penalty_BestzeitMaennlichNetto * 0.2)
+            mp_Penalty_BestzeitMaennlichPenalty = (mp_Penalty_BestzeitMaennlichNetto * 1.2)
+            myReader.Close()
 
-        ' StartNummern mit Ergcode besetzt, nicht in der Wertung
-        mp_Penalty_WeiblichNIZ = GetStartNummernNachErgcode(Durchgang, 2, "W")
-        ' Ergcode 2 fills the NIZ list and Ergcode 3 fills the DQ list. Each list holds start
-        ' numbers in ascending order, joined by ", ".
-        mp_Penalty_WeiblichDQ = GetStartNummernNachErgcode(Durchgang, 3, "W")
-        ' This must run after both best times are set, because the overrun query compares against
-        ' the Penalty fields. It also marks every listed racer through DSVAlpin, so each call
-        ' repeats that marking.
-        mp_Penalty_WeiblichZeitueberschreitung = GetStartNummernZeitueberschreitung(Durchgang, "W")
-        mp_Penalty_MaennlichNIZ = GetStartNummernNachErgcode(Durchgang, 2, "M")
-        mp_Penalty_MaennlichDQ = GetStartNummernNachErgcode(Durchgang, 3, "M")
-        mp_Penalty_MaennlichZeitueberschreitung = GetStartNummernZeitueberschreitung(Durchgang, "M")
+            ' StartNummern mit Ergcode besetzt, nicht in der Wertung
+            mp_Penalty_WeiblichNIZ = GetStartNummernNachErgcode(Durchgang, 2, "W")
+            ' Ergcode 2 fills the NIZ list and Ergcode 3 fills the DQ list. Each list holds start
+            ' numbers in ascending order, joined by ", ".
+            mp_Penalty_WeiblichDQ = GetStartNummernNachErgcode(Durchgang, 3, "W")
+            ' This must run after both best times are set, because the overrun query compares against
+            ' the Penalty fields. It also marks every listed racer through DSVAlpin, so each call
+            ' repeats that marking.
+            mp_Penalty_WeiblichZeitueberschreitung = GetStartNummernZeitueberschreitung(Durchgang, "W")
+            mp_Penalty_MaennlichNIZ = GetStartNummernNachErgcode(Durchgang, 2, "M")
+            mp_Penalty_MaennlichDQ = GetStartNummernNachErgcode(Durchgang, 3, "M")
+            mp_Penalty_MaennlichZeitueberschreitung = GetStartNummernZeitueberschreitung(Durchgang, "M")
 
-        ' Daten in DSVAlpin Bewerbsdaten tabelle akutalisieren
-        strSQL = "UPDATE DSVAlpinBewerbsdaten SET " & _
-            "Penalty_Durchgang = " & Durchgang & ", " & _
-            "Penalty_BestzeitWeiblichNachname = ?, " & _
-            "Penalty_BestzeitWeiblichVorname = ?, " & _
-            "Penalty_BestzeitWeiblichStnr = " & mp_Penalty_BestzeitWeiblichStnr & ", " & _
-            "Penalty_BestzeitWeiblichNetto = " & Replace(mp_Penalty_BestzeitWeiblichNetto.ToString(), ",", ".") & ", " & _
-            "Penalty_BestzeitWeiblichNetto20 = " & Replace(mp_Penalty_BestzeitWeiblichNetto20.ToString(), ",", ".") & ", " & _
-            "Penalty_BestzeitWeiblichPenalty = " & Replace(mp_Penalty_BestzeitWeiblichPenalty.ToString(), ",", ".") & ", " & _
-            "Penalty_BestzeitMaennlichNachname = ?, " & _
-            "Penalty_BestzeitMaennlichVorname = ?, " & _
-            "Penalty_BestzeitMaennlichStnr = " & mp_Penalty_BestzeitMaennlichStnr & ", " & _
-            "Penalty_BestzeitMaennlichNetto = " & Replace(mp_Penalty_BestzeitMaennlichNetto.ToString(), ",", ".") & ", " & _
-            "Penalty_BestzeitMaennlichNetto20 = " & Replace(mp_Penalty_BestzeitMaennlichNetto20.ToString(), ",", ".") & ", " & _
-            "Penalty_BestzeitMaennlichPenalty = " & Replace(mp_Penalty_BestzeitMaennlichPenalty.ToString(), ",", ".") & ", " & _
-            "Penalty_WeiblichNIZ = ?, " & _
-            "Penalty_WeiblichDQ = ?, " & _
-            "Penalty_WeiblichZeitueberschreitung = ?, " & _
-            "Penalty_MaennlichNIZ = ?, " & _
-            "Penalty_MaennlichDQ = ?, " & _
-            "Penalty_MaennlichZeitueberschreitung = ? " & _
-            "WHERE RennNr = ?"
-        ' Double.ToString follows the current culture, so under a comma-decimal culture a value
-        ' like 61,08 is turned into 61.08 before it goes into the SQL text. Start numbers and the
-        ' run number are put in as unquoted literals.
-        myCommand = New OleDbCommand(strSQL, myConn)
-        ' OLE DB binds ? placeholders by position, not by name. These adds must follow the order
-        ' of the ? marks in strSQL: four names, then six lists, then RennNr. If(..., String.Empty)
-        ' stores a Nothing field as an empty string.
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_BestzeitWeiblichNachname, String.Empty))
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_BestzeitWeiblichVorname, String.Empty))
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_BestzeitMaennlichNachname, String.Empty))
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_BestzeitMaennlichVorname, String.Empty))
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_WeiblichNIZ, String.Empty))
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_WeiblichDQ, String.Empty))
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_WeiblichZeitueberschreitung, String.Empty))
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_MaennlichNIZ, String.Empty))
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_MaennlichDQ, String.Empty))
-        myCommand.Parameters.AddWithValue("?", If(mp_Penalty_MaennlichZeitueberschreitung, String.Empty))
-        ' The row is chosen where RennNr equals Hauptmenue.DSVAlpinDisziplinBewerbsnummer, the key
-        ' the import writes.
-        myCommand.Parameters.AddWithValue("?", If(Hauptmenue.DSVAlpinDisziplinBewerbsnummer, String.Empty))
-        myCommand.ExecuteNonQuery()
+            ' Daten in DSVAlpin Bewerbsdaten tabelle akutalisieren
+            strSQL = "UPDATE DSVAlpinBewerbsdaten SET " & _
+                "Penalty_Durchgang = " & Durchgang & ", " & _
+                "Penalty_BestzeitWeiblichNachname = ?, " & _
+                "Penalty_BestzeitWeiblichVorname = ?, " & _
+                "Penalty_BestzeitWeiblichStnr = " & mp_Penalty_BestzeitWeiblichStnr & ", " & _
+                "Penalty_BestzeitWeiblichNetto = " & Replace(mp_Penalty_BestzeitWeiblichNetto.ToString(), ",", ".") & ", " & _
+                "Penalty_BestzeitWeiblichNetto20 = " & Replace(mp_Penalty_BestzeitWeiblichNetto20.ToString(), ",", ".") & ", " & _
+                "Penalty_BestzeitWeiblichPenalty = " & Replace(mp_Penalty_BestzeitWeiblichPenalty.ToString(), ",", ".") & ", " & _
+                "Penalty_BestzeitMaennlichNachname = ?, " & _
+                "Penalty_BestzeitMaennlichVorname = ?, " & _
+                "Penalty_BestzeitMaennlichStnr = " & mp_Penalty_BestzeitMaennlichStnr & ", " & _
+                "Penalty_BestzeitMaennlichNetto = " & Replace(mp_Penalty_BestzeitMaennlichNetto.ToString(), ",", ".") & ", " & _
+                "Penalty_BestzeitMaennlichNetto20 = " & Replace(mp_Penalty_BestzeitMaennlichNetto20.ToString(), ",", ".") & ", " & _
+                "Penalty_BestzeitMaennlichPenalty = " & Replace(mp_Penalty_BestzeitMaennlichPenalty.ToString(), ",", ".") & ", " & _
+                "Penalty_WeiblichNIZ = ?, " & _
+                "Penalty_WeiblichDQ = ?, " & _
+                "Penalty_WeiblichZeitueberschreitung = ?, " & _
+                "Penalty_MaennlichNIZ = ?, " & _
+                "Penalty_MaennlichDQ = ?, " & _
+                "Penalty_MaennlichZeitueberschreitung = ? " & _
+                "WHERE RennNr = ?"
+            ' Double.ToString follows the current culture, so under a comma-decimal culture a value
+            ' like 61,08 is turned into 61.08 before it goes into the SQL text. Start numbers and the
+            ' run number are put in as unquoted literals.
+            myCommand = New OleDbCommand(strSQL, myConn)
+            ' OLE DB binds ? placeholders by position, not by name. These adds must follow the order
+            ' of the ? marks in strSQL: four names, then six lists, then RennNr. If(..., String.Empty)
+            ' stores a Nothing field as an empty string.
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_BestzeitWeiblichNachname, String.Empty))
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_BestzeitWeiblichVorname, String.Empty))
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_BestzeitMaennlichNachname, String.Empty))
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_BestzeitMaennlichVorname, String.Empty))
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_WeiblichNIZ, String.Empty))
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_WeiblichDQ, String.Empty))
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_WeiblichZeitueberschreitung, String.Empty))
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_MaennlichNIZ, String.Empty))
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_MaennlichDQ, String.Empty))
+            myCommand.Parameters.AddWithValue("?", If(mp_Penalty_MaennlichZeitueberschreitung, String.Empty))
+            ' The row is chosen where RennNr equals Hauptmenue.DSVAlpinDisziplinBewerbsnummer, the key
+            ' the import writes.
+            myCommand.Parameters.AddWithValue("?", If(Hauptmenue.DSVAlpinDisziplinBewerbsnummer, String.Empty))
+            myCommand.ExecuteNonQuery()
 
-        myConn.Close()
-        If Not (myConn Is Nothing) Then
-            myConn.Dispose()
-        End If
+        Finally
+            If myReader IsNot Nothing AndAlso Not myReader.IsClosed Then
+                myReader.Close()
+            End If
+            myConn.Close()
+            If Not (myConn Is Nothing) Then
+                myConn.Dispose()
+            End If
+        End Try
 
     End Sub
 
@@ -490,50 +496,56 @@ Public Class Penalty
 
         Dim myConn As OleDbConnection = New OleDbConnection
         Dim myCommand As OleDbCommand = New OleDbCommand
-        Dim myReader As OleDbDataReader
+        Dim myReader As OleDbDataReader = Nothing
         Dim strSQL As String
 
         myConn.ConnectionString = My.Settings.DralevikConnectionString
         myCommand.Connection = myConn
         myConn.Open()
+        Try
 
-        '### Select statement
-        strSQL = "SELECT Penalty_Durchgang, Penalty_BestzeitWeiblichNachname, " & _
-            "Penalty_BestzeitWeiblichVorname, Penalty_BestzeitWeiblichStnr, Penalty_BestzeitWeiblichNetto, " & _
-            "Penalty_BestzeitWeiblichNetto20, Penalty_BestzeitWeiblichPenalty, Penalty_BestzeitMaennlichNachname, Penalty_BestzeitMaennlichVorname, " & _
-            "Penalty_BestzeitMaennlichStnr, Penalty_BestzeitMaennlichNetto, Penalty_BestzeitMaennlichNetto20, Penalty_BestzeitMaennlichPenalty, " & _
-            "Penalty_WeiblichNIZ, Penalty_WeiblichDQ, Penalty_WeiblichZeitueberschreitung, Penalty_MaennlichNIZ, Penalty_MaennlichDQ, " & _
-            "Penalty_MaennlichZeitueberschreitung " & _
-            "FROM DSVAlpinBewerbsdaten WHERE RennNr = ?"
-        myCommand.CommandText = strSQL
-        myCommand.Parameters.AddWithValue("?", If(Hauptmenue.DSVAlpinDisziplinBewerbsnummer, String.Empty))
-        myReader = myCommand.ExecuteReader()
+            '### Select statement
+            strSQL = "SELECT Penalty_Durchgang, Penalty_BestzeitWeiblichNachname, " & _
+                "Penalty_BestzeitWeiblichVorname, Penalty_BestzeitWeiblichStnr, Penalty_BestzeitWeiblichNetto, " & _
+                "Penalty_BestzeitWeiblichNetto20, Penalty_BestzeitWeiblichPenalty, Penalty_BestzeitMaennlichNachname, Penalty_BestzeitMaennlichVorname, " & _
+                "Penalty_BestzeitMaennlichStnr, Penalty_BestzeitMaennlichNetto, Penalty_BestzeitMaennlichNetto20, Penalty_BestzeitMaennlichPenalty, " & _
+                "Penalty_WeiblichNIZ, Penalty_WeiblichDQ, Penalty_WeiblichZeitueberschreitung, Penalty_MaennlichNIZ, Penalty_MaennlichDQ, " & _
+                "Penalty_MaennlichZeitueberschreitung " & _
+                "FROM DSVAlpinBewerbsdaten WHERE RennNr = ?"
+            myCommand.CommandText = strSQL
+            myCommand.Parameters.AddWithValue("?", If(Hauptmenue.DSVAlpinDisziplinBewerbsnummer, String.Empty))
+            myReader = myCommand.ExecuteReader()
 
-        '### Daten auflisten
-        myReader.Read()
+            '### Daten auflisten
+            myReader.Read()
 
-        mp_Penalty_Durchgang = CInt(myReader("Penalty_Durchgang"))
-        mp_Penalty_BestzeitWeiblichNachname = CStr(myReader("Penalty_BestzeitWeiblichNachname"))
-        mp_Penalty_BestzeitWeiblichVorname = CStr(myReader("Penalty_BestzeitWeiblichVorname"))
-        mp_Penalty_BestzeitWeiblichStnr = CStr(myReader("Penalty_BestzeitWeiblichStnr"))
-        mp_Penalty_BestzeitWeiblichNetto = CDbl(myReader("Penalty_BestzeitWeiblichNetto"))
-        mp_Penalty_BestzeitWeiblichNetto20 = CDbl(myReader("Penalty_BestzeitWeiblichNetto20"))
-        mp_Penalty_BestzeitWeiblichPenalty = CDbl(myReader("Penalty_BestzeitWeiblichPenalty"))
-        mp_Penalty_WeiblichNIZ = CStr(myReader("Penalty_WeiblichNIZ"))
-        mp_Penalty_WeiblichDQ = CStr(myReader("Penalty_WeiblichDQ"))
-        mp_Penalty_WeiblichZeitueberschreitung = CStr(myReader("Penalty_WeiblichZeitueberschreitung"))
+            mp_Penalty_Durchgang = CInt(myReader("Penalty_Durchgang"))
+            mp_Penalty_BestzeitWeiblichNachname = CStr(myReader("Penalty_BestzeitWeiblichNachname"))
+            mp_Penalty_BestzeitWeiblichVorname = CStr(myReader("Penalty_BestzeitWeiblichVorname"))
+            mp_Penalty_BestzeitWeiblichStnr = CStr(myReader("Penalty_BestzeitWeiblichStnr"))
+            mp_Penalty_BestzeitWeiblichNetto = CDbl(myReader("Penalty_BestzeitWeiblichNetto"))
+            mp_Penalty_BestzeitWeiblichNetto20 = CDbl(myReader("Penalty_BestzeitWeiblichNetto20"))
+            mp_Penalty_BestzeitWeiblichPenalty = CDbl(myReader("Penalty_BestzeitWeiblichPenalty"))
+            mp_Penalty_WeiblichNIZ = CStr(myReader("Penalty_WeiblichNIZ"))
+            mp_Penalty_WeiblichDQ = CStr(myReader("Penalty_WeiblichDQ"))
+            mp_Penalty_WeiblichZeitueberschreitung = CStr(myReader("Penalty_WeiblichZeitueberschreitung"))
 
-        mp_Penalty_BestzeitMaennlichNachname = CStr(myReader("Penalty_BestzeitMaennlichNachname"))
-        mp_Penalty_BestzeitMaennlichVorname = CStr(myReader("Penalty_BestzeitMaennlichVorname"))
-        mp_Penalty_BestzeitMaennlichStnr = CStr(myReader("Penalty_BestzeitMaennlichStnr"))
-        mp_Penalty_BestzeitMaennlichNetto = CDbl(myReader("Penalty_BestzeitMaennlichNetto"))
-        mp_Penalty_BestzeitMaennlichNetto20 = CDbl(myReader("Penalty_BestzeitMaennlichNetto20"))
-        mp_Penalty_BestzeitMaennlichPenalty = CDbl(myReader("Penalty_BestzeitMaennlichPenalty"))
-        mp_Penalty_MaennlichNIZ = CStr(myReader("Penalty_MaennlichNIZ"))
-        mp_Penalty_MaennlichDQ = CStr(myReader("Penalty_MaennlichDQ"))
-        mp_Penalty_MaennlichZeitueberschreitung = CStr(myReader("Penalty_MaennlichZeitueberschreitung"))
-        myReader.Close()
-        myConn.Close()
+            mp_Penalty_BestzeitMaennlichNachname = CStr(myReader("Penalty_BestzeitMaennlichNachname"))
+            mp_Penalty_BestzeitMaennlichVorname = CStr(myReader("Penalty_BestzeitMaennlichVorname"))
+            mp_Penalty_BestzeitMaennlichStnr = CStr(myReader("Penalty_BestzeitMaennlichStnr"))
+            mp_Penalty_BestzeitMaennlichNetto = CDbl(myReader("Penalty_BestzeitMaennlichNetto"))
+            mp_Penalty_BestzeitMaennlichNetto20 = CDbl(myReader("Penalty_BestzeitMaennlichNetto20"))
+            mp_Penalty_BestzeitMaennlichPenalty = CDbl(myReader("Penalty_BestzeitMaennlichPenalty"))
+            mp_Penalty_MaennlichNIZ = CStr(myReader("Penalty_MaennlichNIZ"))
+            mp_Penalty_MaennlichDQ = CStr(myReader("Penalty_MaennlichDQ"))
+            mp_Penalty_MaennlichZeitueberschreitung = CStr(myReader("Penalty_MaennlichZeitueberschreitung"))
+        Finally
+            If myReader IsNot Nothing AndAlso Not myReader.IsClosed Then
+                myReader.Close()
+            End If
+            myConn.Close()
+            myConn.Dispose()
+        End Try
 
     End Sub
 

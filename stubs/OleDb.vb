@@ -492,6 +492,12 @@ Namespace Global.System.Data.OleDb
             mGeschlossen = True
         End Sub
 
+        Public ReadOnly Property IsClosed As Boolean
+            Get
+                Return mGeschlossen
+            End Get
+        End Property
+
         Public Sub Dispose() Implements IDisposable.Dispose
             Close()
         End Sub
