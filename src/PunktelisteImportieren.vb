@@ -63,11 +63,13 @@ Public Class PunktelisteImportieren
 
             'Anzeige der Loading-Progressbar mit der Anzahl der Zeilen in der CSV-Datei
             Dim iDateizeilen As Integer
-            ' Every CR-terminated line is counted, and the last one is held back because it is the
-            ' date line read after the loop. Example: 101 lines in the file give 100 racers.
-            iDateizeilen = FileLineCount(Textbox_LSVDatei.Text) - 1
+            Dim fs As FileStream = Nothing
+            Dim r As StreamReader = Nothing
 
             Try
+                ' Every CR-terminated line is counted, and the last one is held back because it is the
+                ' date line read after the loop. Example: 101 lines in the file give 100 racers.
+                iDateizeilen = FileLineCount(Textbox_LSVDatei.Text) - 1
 
                 ProgressBar1.Visible = True
                 ProgressBar1.Minimum = 0
@@ -82,8 +84,8 @@ Public Class PunktelisteImportieren
 
 
                 ' open existing file for reading.
-                Dim fs As FileStream = New FileStream(Textbox_LSVDatei.Text, FileMode.OpenOrCreate, FileAccess.ReadWrite)
-                Dim r As StreamReader = New StreamReader(fs)
+                fs = New FileStream(Textbox_LSVDatei.Text, FileMode.Open, FileAccess.Read)
+                r = New StreamReader(fs)
                 ' Set the position to the beginning of the file.
                 r.BaseStream.Seek(0, SeekOrigin.Begin)
 
@@ -157,8 +159,15 @@ Public Class PunktelisteImportieren
 
                 Trace.TraceInformation(ex.Message)
                 Trace.Flush()
+                MsgBox("Fehler beim Import der Punkteliste:" & vbCrLf & ex.Message)
 
             Finally
+                If r IsNot Nothing Then
+                    r.Close()
+                End If
+                If fs IsNot Nothing Then
+                    fs.Close()
+                End If
                 If conn IsNot Nothing Then
                     conn.Dispose()
                 End If

@@ -66,6 +66,7 @@ Public Class PunktelisteTests
         liste.LadePunkteliste()
         Assert.Equal(1, liste.Anzahl)
         Assert.DoesNotContain("Es wurden 3 Läufer eingelesen.", Meldungen)
+        Assert.Contains(Meldungen, Function(m) m.StartsWith("Fehler beim Import der Punkteliste:"))
     End Sub
 
 End Class
