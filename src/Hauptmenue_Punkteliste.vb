@@ -1,9 +1,3 @@
-Public Class Hauptmenue_Logo
-
-End Class
-
-
-
 Public Class Hauptmenue_Punkteliste
 
     ''' <summary>

@@ -1,0 +1,3 @@
+Public Class Hauptmenue_Logo
+
+End Class
