@@ -1,4 +1,0 @@
-Partial Class DSVAlpin_Schiedsrichterbericht
-    Inherits System.Windows.Forms.Form
-
-End Class
