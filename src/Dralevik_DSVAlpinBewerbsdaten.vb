@@ -2,9 +2,9 @@ Option Strict Off
 Option Explicit On
 
 '------------------------------------------------------------------------------------------------
-' Typisiertes DataSet Dralevik_DSVAlpinBewerbsdaten: die Teile, die in Dralevik_DSVAlpinBewerbsdaten
-' .Designer.vb und .2 bis .5 fehlen (DataSet-Klasse mit Tabelle, Tabellen-Konstruktor, Spalten,
-' Count/Item, Ereignisse, restliche Zeilen-Eigenschaften und RowChangeEvent).
+' Typisiertes DataSet Dralevik_DSVAlpinBewerbsdaten: die Teile, die in den anderen
+' Dralevik_DSVAlpinBewerbsdaten.*.Designer.vb fehlen (DataSet-Klasse mit Tabelle, Tabellen-Konstruktor,
+' Spalten, Count/Item, Ereignisse, restliche Zeilen-Eigenschaften und RowChangeEvent).
 '------------------------------------------------------------------------------------------------
 <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true)>  _
