@@ -517,7 +517,7 @@ Public Class Hauptmenue
         FileLineCount = 0
         ' Opened read-only and separately from the import stream. It is closed before the import
         ' opens the file.
-        Dim streamReader As New FileStream(Filename, FileMode.Open, FileAccess.Read)
+        Dim stream As New FileStream(Filename, FileMode.Open, FileAccess.Read)
         Try
             Const BufferSize As Integer = 16384
             ' A VB array bound is the upper index, so this holds 16385 bytes while at most 16384
@@ -527,7 +527,7 @@ Public Class Hauptmenue
             Do
                 ' Reading the buffer and checking
                 ' if we have reached the end of the stream.
-                bytesRead = streamReader.Read(buffer, 0, BufferSize)
+                bytesRead = stream.Read(buffer, 0, BufferSize)
 
                 newlineIndex = -1
                 ' Searching for the Cr-byte (13)
@@ -541,10 +541,10 @@ Public Class Hauptmenue
                 Loop While newlineIndex >= 0
 
             Loop While bytesRead <> 0
-            streamReader.Close()
+            stream.Close()
         Finally
-            If streamReader IsNot Nothing Then
-                DirectCast(streamReader, IDisposable).Dispose()
+            If stream IsNot Nothing Then
+                stream.Dispose()
             End If
         End Try
     End Function

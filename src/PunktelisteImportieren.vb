@@ -183,13 +183,13 @@ Public Class PunktelisteImportieren
 
     Private Function FileLineCount(ByVal Filename As String) As Integer
         Dim lineCount As Integer = 0
-        Using reader = New FileStream(Filename, FileMode.Open, FileAccess.Read)
+        Using stream = New FileStream(Filename, FileMode.Open, FileAccess.Read)
             ' The upper bound makes 16385 bytes; only 16384 are filled.
             Dim data(16384) As Byte
             Dim dataRead As Integer
             Dim pos As Integer
             Do
-                dataRead = reader.Read(data, 0, 16384)
+                dataRead = stream.Read(data, 0, 16384)
                 pos = -1
                 Do
                     ' Only the dataRead bytes from this pass are searched. Files with LF-only line
@@ -200,7 +200,7 @@ Public Class PunktelisteImportieren
                     End If
                 Loop While pos >= 0
             Loop While Not dataRead = 0
-            reader.Close()
+            stream.Close()
         End Using
         FileLineCount = lineCount
     End Function
