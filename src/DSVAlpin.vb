@@ -933,7 +933,7 @@ Public Class DSVAlpin
         ' tblZeit keeps the day-fraction value, and ergcode 0 turns the racer into a regular
         ' finisher. A repeated call no longer finds this racer, because the time is no longer
         ' above the penalty time and the code is no longer 2 or 3.
-        strSQL = "UPDATE tblZeit SET netto = " & Replace(CStr(PenaltyZeit), ",", ".").ToString & ", ergcode = 0 WHERE teilnehmer = " & id.ToString & " AND durchgang = " & Durchgang.ToString
+        strSQL = "UPDATE tblZeit SET netto = " & Replace(CStr(PenaltyZeit), ",", ".") & ", ergcode = 0 WHERE teilnehmer = " & id.ToString & " AND durchgang = " & Durchgang.ToString
         cmd = New OleDb.OleDbCommand(strSQL, conOfClass)
         cmd.ExecuteNonQuery()
 
@@ -976,7 +976,7 @@ Public Class DSVAlpin
 
         ' The discipline filter is needed because this database holds times for several
         ' disciplines. The local tblZeit only receives the imported one.
-        strSQL = "UPDATE tblZeit SET netto = " & Replace(CStr(PenaltyZeit), ",", ".").ToString & ", ergcode = 0 WHERE teilnehmer = " & id.ToString & " AND disziplin = " & Disziplin.ToString & " AND durchgang = " & Durchgang.ToString
+        strSQL = "UPDATE tblZeit SET netto = " & Replace(CStr(PenaltyZeit), ",", ".") & ", ergcode = 0 WHERE teilnehmer = " & id.ToString & " AND disziplin = " & Disziplin.ToString & " AND durchgang = " & Durchgang.ToString
         cmd = New OleDb.OleDbCommand(strSQL, connect1)
         cmd.ExecuteNonQuery()
 
