@@ -1476,7 +1476,6 @@ Public Class DB
                 cmd.Parameters.AddWithValue("?", Punkte)
                 cmd.ExecuteNonQuery()
             End If
-            reader.Close()
             aConn.Close()
         Catch ex As Exception
             Trace.TraceInformation(ex.Message)

@@ -107,8 +107,8 @@ Public Class DSVAlpinResultateImportieren
             ProgressBar1.Value = 0
             ProgressBar1.Step = 1
 
-            ' The combo box text is the discipline name, picked or typed. It is stored on the main window and used
-            ' as the key for looking up the type.
+            ' The combo box text is the discipline name, picked or typed. It is stored on the main
+            ' window and used as the key for looking up the type.
             Dim disziplinname As String = ComboBox_Disziplinname.Text
 
             Dim dbConn As New OleDbConnection

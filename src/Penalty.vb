@@ -321,9 +321,7 @@ Public Class Penalty
             myCommand.ExecuteNonQuery()
 
         Finally
-            If myReader IsNot Nothing AndAlso Not myReader.IsClosed Then
-                myReader.Close()
-            End If
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
             If Not (myConn Is Nothing) Then
                 myConn.Dispose()
@@ -540,9 +538,7 @@ Public Class Penalty
             mp_Penalty_MaennlichDQ = CStr(myReader("Penalty_MaennlichDQ"))
             mp_Penalty_MaennlichZeitueberschreitung = CStr(myReader("Penalty_MaennlichZeitueberschreitung"))
         Finally
-            If myReader IsNot Nothing AndAlso Not myReader.IsClosed Then
-                myReader.Close()
-            End If
+            If myReader IsNot Nothing Then myReader.Close()
             myConn.Close()
             myConn.Dispose()
         End Try

@@ -492,12 +492,6 @@ Namespace Global.System.Data.OleDb
             mGeschlossen = True
         End Sub
 
-        Public ReadOnly Property IsClosed As Boolean
-            Get
-                Return mGeschlossen
-            End Get
-        End Property
-
         Public Sub Dispose() Implements IDisposable.Dispose
             Close()
         End Sub
