@@ -234,13 +234,15 @@ Public Class Penalty
                 "FROM tblTeilnehmer INNER JOIN tblZeit ON tblZeit.teilnehmer = tblTeilnehmer.id WHERE tblTeilnehmer.sex = 'W' AND tblZeit.Durchgang = " & _
                 Durchgang.ToString() & " AND tblZeit.Ergcode = 0 AND tblZeit.Disziplin = " & Disziplin & " ORDER BY tblZeit.netto"
             myReader = myCommand.ExecuteReader()
-            ' Read's result is not checked. If no woman has a row with Ergcode 0 in this run and
-            ' discipline, the column access below throws and nothing is written to the database.
-            myReader.Read()
-            mp_Penalty_BestzeitWeiblichNachname = CStr(myReader("Nachname"))
-            mp_Penalty_BestzeitWeiblichVorname = CStr(myReader("Vorname"))
-            mp_Penalty_BestzeitWeiblichStnr = CStr(myReader("startnr"))
-            mp_Penalty_BestzeitWeiblichNetto = CDbl(myReader("netto"))
+            ' If no woman has a row with Ergcode 0 in this run and discipline (a race for men
+            ' only), names stay empty and start number, best time and limits stay 0.
+            mp_Penalty_BestzeitWeiblichStnr = "0"
+            If myReader.Read() Then
+                mp_Penalty_BestzeitWeiblichNachname = CStr(myReader("Nachname"))
+                mp_Penalty_BestzeitWeiblichVorname = CStr(myReader("Vorname"))
+                mp_Penalty_BestzeitWeiblichStnr = CStr(myReader("startnr"))
+                mp_Penalty_BestzeitWeiblichNetto = CDbl(myReader("netto"))
+            End If
             mp_Penalty_BestzeitWeiblichNetto20 = (mp_Penalty_BestzeitWeiblichNetto * 0.2)
             ' The limit is 120 % of the best time, and Netto20 is the 20 % margin on its own. For
             ' example, a best time of 50.00 s gives Netto20 10.00 and Penalty 60.00.
@@ -251,14 +253,15 @@ Public Class Penalty
             myCommand.CommandText = "SELECT TOP 1 tblTeilnehmer.Nachname, tblTeilnehmer.Vorname, tblTeilnehmer.sex, tblTeilnehmer.startnr, tblZeit.netto " & _
                 "FROM tblTeilnehmer INNER JOIN tblZeit ON tblZeit.teilnehmer = tblTeilnehmer.id WHERE tblTeilnehmer.sex = 'M' AND tblZeit.Durchgang = " & _
                 Durchgang.ToString() & " AND tblZeit.Ergcode = 0 AND tblZeit.Disziplin = " & Disziplin & " ORDER BY tblZeit.netto"
-            ' This is the same query for men. If no man qualifies, the read below throws after the
-            ' women's values are already in the fields but before anything is written.
+            ' This is the same query for men, with the same values 0 when no man qualifies.
             myReader = myCommand.ExecuteReader()
-            myReader.Read()
-            mp_Penalty_BestzeitMaennlichNachname = CStr(myReader("Nachname"))
-            mp_Penalty_BestzeitMaennlichVorname = CStr(myReader("Vorname"))
-            mp_Penalty_BestzeitMaennlichStnr = CStr(myReader("startnr"))
-            mp_Penalty_BestzeitMaennlichNetto = CDbl(myReader("netto"))
+            mp_Penalty_BestzeitMaennlichStnr = "0"
+            If myReader.Read() Then
+                mp_Penalty_BestzeitMaennlichNachname = CStr(myReader("Nachname"))
+                mp_Penalty_BestzeitMaennlichVorname = CStr(myReader("Vorname"))
+                mp_Penalty_BestzeitMaennlichStnr = CStr(myReader("startnr"))
+                mp_Penalty_BestzeitMaennlichNetto = CDbl(myReader("netto"))
+            End If
             mp_Penalty_BestzeitMaennlichNetto20 = (mp_Penalty_BestzeitMaennlichNetto * 0.2)
             mp_Penalty_BestzeitMaennlichPenalty = (mp_Penalty_BestzeitMaennlichNetto * 1.2)
             myReader.Close()

@@ -94,6 +94,21 @@ Public Class PenaltyTests
     End Sub
 
     <Fact>
+    Public Sub PenaltiesFuerEinRennenNurMitFrauen()
+        DralevikDbErstellen()
+        Dim sPfad As String = Bewerb({1, "W", 0, 50.0}, {2, "W", 0, 61.0}, {3, "W", 2, 0.0})
+
+        AufSta(Sub() PenaltiesBerechnen(sPfad))
+
+        ' Ohne gültige Zeit eines Mannes bleiben seine Werte 0; die Frauen werden voll berechnet
+        Assert.Contains("Penalties wurden berechnet!", Meldungen)
+        Dim b As DataRow = Lesen(DralevikDb(), "SELECT * FROM DSVAlpinBewerbsdaten WHERE RennNr = 'GS0815'").Rows(0)
+        Assert.Equal("1 2 3 0 0", b("Penalty_BestzeitWeiblichStnr") & " " & b("Penalty_WeiblichZeitueberschreitung") & " " & b("Penalty_WeiblichNIZ") & " " &
+                     b("Penalty_BestzeitMaennlichStnr") & " " & b("Penalty_BestzeitMaennlichPenalty"))
+        Assert.Equal("2 1 3 bis 3", Startreihenfolge())
+    End Sub
+
+    <Fact>
     Public Sub BerichteZeigenDieBerechnetenDaten()
         Dim texte As New List(Of String)
         DralevikDbErstellen()
