@@ -250,8 +250,8 @@ Public Class LiveTiming
 
         Dim Anzahl As Integer = AnzahlInDerWertung + AnzahlNichtInDerWertung
         ' The value must lie within ProgressBar1.Maximum, which is set to AnzahlGesamt only when
-        ' live timing starts.
-        ProgressBar1.Value = Anzahl
+        ' live timing starts; rows left in tblLive may count more, so the bar stops at its maximum.
+        ProgressBar1.Value = Math.Min(Anzahl, ProgressBar1.Maximum)
         TextBox_HinweisAbgeschlossen.Text = Anzahl & " von " & AnzahlGesamt
     End Sub
 
@@ -744,8 +744,8 @@ Public Class LiveTiming
                             "tblZeit.ergcode, " &
                             "0 " &
                         "FROM ((tblTeilnehmer INNER JOIN tblZeit ON tblTeilnehmer.id = tblZeit.teilnehmer) " &
-                                "INNER JOIN tblKlasse ON tblTeilnehmer.klasse = tblKlasse.id) " &
-                             "INNER JOIN tblGruppe ON tblGruppe.id = tblKlasse.gruppe IN '" & Textbox_PfadDSVAlpin.Text & "' " &
+                                "LEFT JOIN tblKlasse ON tblTeilnehmer.klasse = tblKlasse.id) " &
+                             "LEFT JOIN tblGruppe ON tblGruppe.id = tblKlasse.gruppe IN '" & Textbox_PfadDSVAlpin.Text & "' " &
                         "WHERE tblZeit.disziplin = " & ComboBox_Disziplin.SelectedValue & " AND " &
                               "tblZeit.durchgang = " & ComboBox_Durchgang.SelectedValue & " AND " &
                               "tblZeit.teilnehmer = " & teilnehmer
@@ -753,6 +753,7 @@ Public Class LiveTiming
         Mycmd.CommandText = SQLStatement
         MyReader = Mycmd.ExecuteReader()
 
+        ' A racer without a class or group row is still found, with empty klname and grpname.
         ' If no row matches, every p_ field keeps the values of the racer read before.
         If MyReader.Read() Then
 
@@ -764,8 +765,8 @@ Public Class LiveTiming
             p_jahrgang = MyReader("jahrgang")
             p_verein = IIf(IsDBNull(MyReader("verein")), String.Empty, MyReader("verein"))
             p_nation = MyReader("nation")
-            p_klname = MyReader("klname")
-            p_grpname = MyReader("grpname")
+            p_klname = IIf(IsDBNull(MyReader("klname")), String.Empty, MyReader("klname"))
+            p_grpname = IIf(IsDBNull(MyReader("grpname")), String.Empty, MyReader("grpname"))
             p_disziplin = MyReader("disziplin")
             p_durchgang = MyReader("durchgang")
             p_start = IIf(IsDBNull(MyReader("start")), 0, MyReader("start"))

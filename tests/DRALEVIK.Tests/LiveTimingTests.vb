@@ -72,6 +72,37 @@ Public Class LiveTimingTests
     End Sub
 
     <Fact>
+    Public Sub VolleTabelleUndLaeuferOhneKlasse()
+        DralevikDbErstellen()
+        Dim sPfad As String = Bewerb(3)
+        ' 101 abgeschlossene Läufer aus einem früheren Rennen in tblLive
+        Ausfuehren(DralevikDb(), Enumerable.Range(101, 101).Select(Function(k) "INSERT INTO tblLive (id, startnr, sex, nachname, vorname, jahrgang, verein, nation, klname, grname, disziplin, durchgang, " &
+                   "Zeit1, Zeit2, ZeitGesamt, ergcode, uebertragen, TimeIn) VALUES (" & k & ", " & k & ", 'W', 'Alt', 'Vorname', 2010, 'SC', 'GER', 'Schüler', 'Jugend', 3, 1, 0, 0, 0, 0, 0, '2026-12-17 10:00:00')").ToArray())
+        ' 1 und 2 auf der Strecke; 2 in einer Klasse ohne Zeile, 3 in einer Klasse ohne Gruppe
+        Ausfuehren(Jet & sPfad, "INSERT INTO tblZeit (teilnehmer, disziplin, durchgang, start) VALUES (1, 3, 1, 0.4)",
+                   "INSERT INTO tblZeit (teilnehmer, disziplin, durchgang, start) VALUES (2, 3, 1, 0.4)",
+                   "UPDATE tblTeilnehmer SET klasse = 9 WHERE id = 2", "UPDATE tblTeilnehmer SET klasse = 2 WHERE id = 3",
+                   "INSERT INTO tblKlasse VALUES (2, 'Damen', 9)")
+        Zeit(sPfad, 3, 3, 1, 0, 61.5)
+
+        AufSta(Sub()
+                   Dim f = Global.DRALEVIK.My.MyProject.Forms.LiveTiming
+                   f.Show()
+                   Assert.Equal("101 von 0", f.TextBox_HinweisAbgeschlossen.Text)
+                   Waehlen(f.OpenFileDialog1, sPfad)
+                   f.ComboBox_Disziplin.SelectedValue = "3"
+                   f.ComboBox_Durchgang.SelectedValue = "1"
+                   f.ComboBox_MaxLaufzeit.SelectedValue = "30"
+                   For i As Integer = 1 To 4
+                       Tick(f, "HoleZeiten")
+                   Next
+               End Sub)
+
+        Dim dt As DataTable = Lesen(DralevikDb(), "SELECT id, nachname, klname, grname FROM tblLive WHERE id < 100 ORDER BY id")
+        Assert.Equal("1 Huber1 Schüler Jugend|2 Huber2  |3 Huber3 Damen ", String.Join("|", dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))))
+    End Sub
+
+    <Fact>
     Public Sub BefuellenSchreibtZeitenInDieBewerbsdatei()
         DralevikDbErstellen()
         Dim sPfad As String = Bewerb(3)
